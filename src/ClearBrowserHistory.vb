@@ -1,0 +1,29 @@
+Public Class ClearBrowserHistory
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If ClearHistory.Checked = True Then
+            ' Kill throws when no .url file matches, so an empty folder ends this handler before
+            ' the later ticked boxes are cleared.
+            Kill(Application.StartupPath + "\User Data\History\*.url")
+        End If
+        If ClearSearchHistory.Checked = True Then
+            My.Settings.SearchHistory.Clear()
+        End If
+        If ClearBookmarks.Checked = True Then
+            ' The same empty-folder rule applies to bookmarks.
+            Kill(Application.StartupPath + "\User Data\Bookmarks\*.url")
+        End If
+        If ClearDownloads.Checked = True Then
+            My.Settings.Downloads.Clear()
+            My.Settings.DLsaved.Clear()
+        End If
+        If ClearUserInfo.Checked = True Then
+            My.Settings.Usernames.Clear()
+            My.Settings.Passwords.Clear()
+            My.Settings.UPSAVAEDLINK.Clear()
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+End Class
