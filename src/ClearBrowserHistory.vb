@@ -1,16 +1,18 @@
 Public Class ClearBrowserHistory
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ClearHistory.Checked = True Then
-            ' Kill throws when no .url file matches, so an empty folder ends this handler before
+            ' Kill throws when no .fwh file matches, so an empty folder ends this handler before
             ' the later ticked boxes are cleared.
-            Kill(Application.StartupPath + "\User Data\History\*.url")
+            Kill(Application.StartupPath + "\User Data\History\*.fwh")
         End If
         If ClearSearchHistory.Checked = True Then
             My.Settings.SearchHistory.Clear()
         End If
         If ClearBookmarks.Checked = True Then
             ' The same empty-folder rule applies to bookmarks.
-            Kill(Application.StartupPath + "\User Data\Bookmarks\*.url")
+            Kill(Application.StartupPath + "\User Data\Bookmarks\*.fwbook")
+            My.Settings.BmURL.Clear()
+            My.Settings.BmTitle.Clear()
         End If
         If ClearDownloads.Checked = True Then
             My.Settings.Downloads.Clear()

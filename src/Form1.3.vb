@@ -144,7 +144,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DuplicateTabToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DuplicateTabToolStripMenuItem1.Click
-        DuplicateTabToolStripMenuItem1.PerformClick()
+        DuplicateTabToolStripMenuItem2.PerformClick()
     End Sub
 
     Private Sub BookmarkThisTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookmarkThisTabToolStripMenuItem.Click

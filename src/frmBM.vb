@@ -17,6 +17,10 @@ Public Class frmBM
             lvt = ListView1.Items.Add(file.OpenText.ReadToEnd)
             lvt.SubItems.Add(file.Name)
         Next
+        ' Normal tabs keep their bookmarks in the BmURL and BmTitle settings.
+        For i As Integer = 0 To My.Settings.BmURL.Count - 1
+            ListView1.Items.Add(My.Settings.BmURL(i)).SubItems.Add(My.Settings.BmTitle(i))
+        Next
 
     End Sub
 

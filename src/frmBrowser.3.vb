@@ -401,7 +401,7 @@ Partial Public Class frmBrowser
         Button9.PerformClick()
     End Sub
 
-    Private Sub AddToBookmarksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToBookmarksToolStripMenuItem.Click
+    Private Sub AddToBookmarksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToBookmarksToolStripMenuItem.Click, Button9.Click
         If MessageBox.Show("Are you sure want to add " & FireWebBrowser.Url.ToString & " to Bookmarks.", String.Empty, MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
             ' BmURL and BmTitle are parallel lists: entry i of one belongs to entry i of the
             ' other, so both must always be added or removed together.
@@ -423,7 +423,7 @@ Partial Public Class frmBrowser
         Panel2.SendToBack()
     End Sub
 
-    Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2.Click
+    Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2.Click, InspectElementToolStripMenuItem.Click, InspectElementToolStripMenuItem1.Click, InspectElementToolStripMenuItem2.Click
         If Panel2.Visible = False Then
             Panel2.Visible = True
             Panel2.BringToFront()
@@ -609,5 +609,44 @@ Partial Public Class frmBrowser
 
     Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem24.Click
         SaveImageToolStripMenuItem.PerformClick()
+    End Sub
+
+    Private Sub CopyLinkedTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyLinkedTextToolStripMenuItem.Click
+        System.Windows.Forms.Clipboard.SetText(FireWebBrowser.Document.ActiveElement.InnerText)
+    End Sub
+
+    Private Sub TranslateToEnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TranslateToEnglishToolStripMenuItem.Click
+        Dim browser As New frmBrowser()
+        Form1.TabControl1.TabPages.Add(browser)
+        Form1.Addtab.Location = New Point((Form1.Addtab.Location.X + 200), (Form1.Addtab.Location.Y + 0))
+        browser.FireWebBrowser.Navigate("http://translate.google.com/translate?sl=auto&tl=en&u=" & FireWebBrowser.Url.ToString)
+    End Sub
+
+    Private Sub Bar_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Addressbar.DragEnter, SearchBar.DragEnter
+        If e.Data.GetDataPresent(DataFormats.Text) Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
+        End If
+    End Sub
+
+    Private Sub Bar_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Addressbar.DragDrop, SearchBar.DragDrop
+        CType(sender, ComboBox).Text = e.Data.GetData(DataFormats.Text)
+    End Sub
+
+    Private Sub Addressbar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Addressbar.TextChanged
+        If My.Settings.FasterNavigating = True Then
+            FireWebBrowser.Navigate(Addressbar.Text)
+        End If
+    End Sub
+
+    Private Sub SearchBar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBar.TextChanged
+        If My.Settings.FasterSearch = True Then
+            FireWebBrowser.Navigate(My.Settings.searchengine & SearchBar.Text)
+        End If
+    End Sub
+
+    Private Sub SearchBar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBar.SelectedIndexChanged
+        FireWebBrowser.Navigate(My.Settings.searchengine & SearchBar.Text)
     End Sub
 End Class

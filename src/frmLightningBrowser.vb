@@ -21,7 +21,7 @@ Partial Public Class frmLightningBrowser
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents GeckoWebBrowser1 As Gecko.GeckoWebBrowser
 
-    Private Sub GeckoWebBrowser1_Navigating(ByVal sender As Object, ByVal e As Gecko.GeckoNavigatingEventArgs)
+    Private Sub GeckoWebBrowser1_Navigating(ByVal sender As Object, ByVal e As Gecko.GeckoNavigatingEventArgs) Handles GeckoWebBrowser1.Navigating
         Me.Text = "Connecting..."
         PictureBox1.Visible = True
 
@@ -191,7 +191,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub GeckoWebBrowser1_Redirecting(ByVal sender As Object, ByVal e As Gecko.GeckoRedirectingEventArgs)
+    Private Sub GeckoWebBrowser1_Redirecting(ByVal sender As Object, ByVal e As Gecko.GeckoRedirectingEventArgs) Handles GeckoWebBrowser1.Redirecting
         If My.Settings.UseRedirect = True Then
 
             Dim mw = MessageBox.Show("You are redirecting to " & e.Uri.ToString() & ".Are Your Sure want to redirect to this site.", "Redirect Notice", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -205,7 +205,7 @@ Partial Public Class frmLightningBrowser
         End If
     End Sub
 
-    Private Sub GeckoWebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GeckoWebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GeckoWebBrowser1.StatusTextChanged
         Me.ToolStripStatusLabel1.Text = GeckoWebBrowser1.StatusText
 
 
@@ -260,7 +260,7 @@ Partial Public Class frmLightningBrowser
     End Sub
 
 
-    Private Sub GeckoWebBrowser1_JavascriptError(ByVal sender As Object, ByVal e As Gecko.JavascriptErrorEventArgs)
+    Private Sub GeckoWebBrowser1_JavascriptError(ByVal sender As Object, ByVal e As Gecko.JavascriptErrorEventArgs) Handles GeckoWebBrowser1.JavascriptError
 
         If My.Settings.ShowJSError = True Then
             'JAVASCRIPT ERROR REPORTER
@@ -280,7 +280,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub ProtectionAgainstMalwareHackingTrackingAndPhishingSitesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ProtectionAgainstMalwareHackingTrackingAndPhishingSitesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProtectionAgainstMalwareHackingTrackingAndPhishingSitesToolStripMenuItem.Click
         If My.Settings.SiteProtection = False Then
             My.Settings.SiteProtection = True
         Else
@@ -288,7 +288,7 @@ Partial Public Class frmLightningBrowser
         End If
     End Sub
 
-    Private Sub GeckoWebBrowser1_CreateWindow2(ByVal sender As Object, ByVal e As Gecko.GeckoCreateWindow2EventArgs)
+    Private Sub GeckoWebBrowser1_CreateWindow2(ByVal sender As Object, ByVal e As Gecko.GeckoCreateWindow2EventArgs) Handles GeckoWebBrowser1.CreateWindow2
         If My.Settings.PopupBlocker = True Then
 
             e.Cancel = True
@@ -296,7 +296,7 @@ Partial Public Class frmLightningBrowser
         End If
     End Sub
 
-    Private Sub Addressbar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Addressbar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Addressbar.TextChanged
         If My.Settings.FasterNavigating = True Then
             Me.GeckoWebBrowser1.Navigate(Me.Addressbar.Text)
 
@@ -311,7 +311,7 @@ Partial Public Class frmLightningBrowser
     End Sub
 
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         'AUTO-FILL FEATURE IN SETTINGS
 
         If Me.CheckBox1.Checked = True Then
@@ -327,18 +327,18 @@ Partial Public Class frmLightningBrowser
     End Sub
 
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Panel4.Visible = False
 
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Panel4.Visible = True
         GeckoWebBrowser1.BringToFront()
 
     End Sub
 
-    Private Sub GeckoWebBrowser1_DomSubmit(ByVal sender As Object, ByVal e As Gecko.GeckoDomEventArgs)
+    Private Sub GeckoWebBrowser1_DomSubmit(ByVal sender As Object, ByVal e As Gecko.GeckoDomEventArgs) Handles GeckoWebBrowser1.DomSubmit
         'Username & Password Getter
 
         If MsgBox("Save Username and Password", MsgBoxStyle.YesNo, "Save Username and Password") = MsgBoxResult.Yes Then
@@ -355,7 +355,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         If My.Settings.EnableSiteFill = True Then
             'Google Accounts
             If My.Settings.AutoFillSite = "Google Accounts" Then
@@ -414,7 +414,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub EditorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EditorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditorToolStripMenuItem.Click
         'Text EDITOR
 
         GeckoWebBrowser1.Document.Body.ContentEditable = ""
@@ -422,7 +422,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub CaptureWholePageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CaptureWholePageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CaptureWholePageToolStripMenuItem.Click
         Dim form1 As New ImageEditor
         form1.Show()
 
@@ -431,7 +431,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub CaptureVisibleRegionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CaptureVisibleRegionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CaptureVisibleRegionToolStripMenuItem.Click
         Dim form1 As New ImageEditor
         form1.Show()
 
@@ -441,7 +441,7 @@ Partial Public Class frmLightningBrowser
     End Sub
 
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim newBrowser As New frmLightningBrowser
         Form1.TabControl1.TabPages.Add(newBrowser)
         My.Settings.Dom = Me.GeckoWebBrowser1.Document.Domain
@@ -465,7 +465,7 @@ Partial Public Class frmLightningBrowser
 
     End Function
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
         Dim form As New frmDetectRSS
         form.Show()
@@ -504,7 +504,7 @@ Partial Public Class frmLightningBrowser
         SearchBar.Text = e.Data.GetData(DataFormats.Text)
     End Sub
 
-    Private Sub AddressBar_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub AddressBar_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Addressbar.DragEnter
         If e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
@@ -512,11 +512,11 @@ Partial Public Class frmLightningBrowser
         End If
     End Sub
 
-    Private Sub AddressBar_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub AddressBar_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Addressbar.DragDrop
         Addressbar.Text = e.Data.GetData(DataFormats.Text)
     End Sub
 
-    Private Sub GeckoWebBrowser1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub GeckoWebBrowser1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles GeckoWebBrowser1.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
         Else
@@ -524,14 +524,14 @@ Partial Public Class frmLightningBrowser
         End If
     End Sub
 
-    Private Sub GeckoWebBrowser1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub GeckoWebBrowser1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles GeckoWebBrowser1.DragDrop
         Dim droppedFiles As String() = TryCast(e.Data.GetData(DataFormats.FileDrop), String())
         If droppedFiles IsNot Nothing AndAlso droppedFiles.Length > 0 Then
             GeckoWebBrowser1.Navigate(droppedFiles(0))
         End If
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         Dim newBrowser As New frmLightningBrowser
         Form1.TabControl1.TabPages.Add(newBrowser)
         My.Settings.Dom = Me.GeckoWebBrowser1.Document.Domain
@@ -543,7 +543,7 @@ Partial Public Class frmLightningBrowser
 
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         If Directory.Exists(Application.StartupPath & "\User Data\Bookmarks\") Then
 
             Dim bookmark As New System.IO.StreamWriter(Application.StartupPath & "\User Data\Bookmarks\" & BookmarkFileName(Me.GeckoWebBrowser1.DocumentTitle) & ".fwbook")
@@ -577,5 +577,54 @@ Partial Public Class frmLightningBrowser
     Private Sub GeckoWebBrowser1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 
+    End Sub
+
+    Private Sub Addressbar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Addressbar.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            GeckoWebBrowser1.Navigate(Addressbar.Text)
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        GeckoWebBrowser1.Navigate(Addressbar.Text)
+    End Sub
+
+    Private Sub SearchBar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBar.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            GeckoWebBrowser1.Navigate(My.Settings.searchengine & SearchBar.Text)
+            If PrivateMode.Text = "False" Then My.Settings.SearchHistory.Add(SearchBar.Text)
+        End If
+    End Sub
+
+    Private Sub GeckoWebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.EventArgs) Handles GeckoWebBrowser1.DocumentCompleted
+        If GeckoWebBrowser1.DocumentTitle <> String.Empty Then
+            Me.Text = GeckoWebBrowser1.DocumentTitle
+        Else
+            Me.Text = GeckoWebBrowser1.Url.ToString()
+        End If
+        Addressbar.Text = GeckoWebBrowser1.Url.ToString()
+        PictureBox1.Visible = False
+        If Form1.TabControl1.SelectedForm Is Me Then Form1.Text = Me.Text & " - " & Application.ProductName
+    End Sub
+
+    Public Function Panelvisible(ByVal visible As Boolean)
+        Panel1.Visible = visible
+    End Function
+
+    Public Function ToolStipvisible(ByVal visible As Boolean)
+        StatusStrip1.Visible = visible
+    End Function
+
+    Public Sub showfindbar()
+        FindPanel.Visible = True
+        FindText.Focus()
+    End Sub
+
+    Private Sub FindButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindButton.Click
+        If GeckoWebBrowser1.Document.Body.TextContent.IndexOf(FindText.Text, StringComparison.CurrentCultureIgnoreCase) >= 0 Then
+            ToolStripStatusLabel1.Text = "Found """ & FindText.Text & """ on this page."
+        Else
+            ToolStripStatusLabel1.Text = """" & FindText.Text & """ is not on this page."
+        End If
     End Sub
 End Class
