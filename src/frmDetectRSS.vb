@@ -4,8 +4,12 @@
 ''' </summary>
 Public Class frmDetectRSS
     Private Sub frmDetectRSS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If ListBox1.Items.Count <> 0 OrElse Not TypeOf Me.Owner Is frmBrowser Then Exit Sub
-        Dim page As WebBrowser = CType(Me.Owner, frmBrowser).FireWebBrowser
+        ' ShowDialog(tab) may make the main window the Owner of a tab hosted in it; the tab that
+        ' showed this window is then the selected one.
+        Dim tab As Form = Me.Owner
+        If Not TypeOf tab Is frmBrowser AndAlso tab Is Form1 Then tab = Form1.TabControl1.SelectedForm
+        If ListBox1.Items.Count <> 0 OrElse Not TypeOf tab Is frmBrowser Then Exit Sub
+        Dim page As WebBrowser = CType(tab, frmBrowser).FireWebBrowser
         If page.Document Is Nothing Then Exit Sub
         For Each element As HtmlElement In page.Document.GetElementsByTagName("link")
             If element.GetAttribute("type") = "application/rss+xml" Then

@@ -1,0 +1,48 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class GeckoForms
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GeckoForm = New Gecko.GeckoWebBrowser()
+        Me.SuspendLayout()
+        '
+        'GeckoForm
+        '
+        Me.GeckoForm.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GeckoForm.Location = New System.Drawing.Point(0, 0)
+        Me.GeckoForm.Name = "GeckoForm"
+        Me.GeckoForm.Size = New System.Drawing.Size(640, 480)
+        Me.GeckoForm.TabIndex = 0
+        '
+        'GeckoForms
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(640, 480)
+        Me.Controls.Add(Me.GeckoForm)
+        Me.Name = "GeckoForms"
+        Me.Text = "FireWeb"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GeckoForm As Gecko.GeckoWebBrowser
+End Class
