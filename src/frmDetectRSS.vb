@@ -11,7 +11,7 @@ Public Class frmDetectRSS
         If ListBox1.Items.Count <> 0 OrElse Not TypeOf tab Is frmBrowser Then Exit Sub
         Dim page As WebBrowser = CType(tab, frmBrowser).FireWebBrowser
         If page.Document Is Nothing Then Exit Sub
-        For Each element As HtmlElement In page.Document.GetElementsByTagName("link")
+        For Each element As HtmlElement In page.Document.All
             If element.GetAttribute("type") = "application/rss+xml" Then
                 ListBox1.Items.Add(New Uri(page.Url, element.GetAttribute("href")).ToString)
             End If
