@@ -29,6 +29,7 @@ Partial Class CheckForUpdates
         '
         'Label1
         '
+        Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 15)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(336, 20)
@@ -67,6 +68,7 @@ Partial Class CheckForUpdates
         Me.Name = "CheckForUpdates"
         Me.Text = "Check for Updates"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
