@@ -166,7 +166,7 @@ Public Class TabControl
         Pages.Controls.Add(form)
         AddHandler form.TextChanged, Sub() Strip.Invalidate()
         AddHandler form.FormClosed, AddressOf Form_FormClosed
-        form.Show()
+        ' Selecting shows the form, so it loads as the selected tab.
         SelectForm(form)
     End Sub
 
