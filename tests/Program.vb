@@ -5,6 +5,11 @@ Friend Module Program
         Return ElreVex.My.MyProject.Forms
     End Function
 
+    ''' <summary>The program's settings (My.Settings).</summary>
+    Public Function Settings() As ElreVex.My.MySettings
+        Return ElreVex.My.MySettings.Default
+    End Function
+
     ''' <summary>Shows the main window if it is not showing, and returns it.</summary>
     Public Function Window() As Form1
         If Not Forms.Form1.Visible Then Forms.Form1.Show()
