@@ -1,6 +1,7 @@
 ' Part of the mono-webkit renderer stand-in (see WebBrowser.vb): the page as Mono.WebBrowser's DOM
 ' interfaces show it to WinForms' HtmlDocument and HtmlElement, over a document parsed by
 ' HtmlAgilityPack, and the plain line layout that the engine draws and points into.
+Imports System.Reflection
 Imports HtmlAgilityPack
 Imports Mono.WebBrowser.DOM
 
@@ -76,15 +77,36 @@ Namespace Mono.WebKit
         Public Event OnBlur As NodeEventHandler Implements INode.OnBlur
         Public Event OnFocus As NodeEventHandler Implements INode.OnFocus
 
-        ''' <summary>Raises a pointer event of this node, naming the element under the pointer.</summary>
-        Friend Sub Fire(name As String, target As Node)
-            Dim e As New NodeEventArgs(target)
+        ''' <summary>
+        ''' Raises a pointer event of this node, naming the element under the pointer. Mono's
+        ''' HtmlDocument would give its handlers empty HtmlElementEventArgs, so for each HtmlDocument
+        ''' subscribed its own handler list (its Events(key)) is called here, once, with the buttons
+        ''' pressed and the pointer's position in the window (the points GetElementFromPoint takes).
+        ''' </summary>
+        Friend Sub Fire(name As String, target As Node, buttons As MouseButtons, at As Point)
+            Dim handler As [Delegate] = Nothing
             Select Case name
-                Case "MouseMove" : RaiseEvent MouseMove(Me, e)
-                Case "MouseDown" : RaiseEvent MouseDown(Me, e)
-                Case "MouseUp" : RaiseEvent MouseUp(Me, e)
-                Case "Click" : RaiseEvent Click(Me, e)
+                Case "MouseMove" : handler = MouseMoveEvent
+                Case "MouseDown" : handler = MouseDownEvent
+                Case "MouseUp" : handler = MouseUpEvent
+                Case "Click" : handler = ClickEvent
             End Select
+            If handler Is Nothing Then Return
+            Dim done As New List(Of Object)
+            Dim hidden = BindingFlags.NonPublic Or BindingFlags.Instance
+            Dim t = GetType(HtmlElementEventArgs)
+            For Each h In handler.GetInvocationList()
+                If Not TypeOf h.Target Is System.Windows.Forms.HtmlDocument Then
+                    Engine.Raise(h, Me, New NodeEventArgs(target))
+                ElseIf Not done.Contains(h.Target) Then
+                    done.Add(h.Target)
+                    Dim args = Activator.CreateInstance(t, True)
+                    t.GetField("mouse_buttons_pressed", hidden).SetValue(args, buttons)
+                    t.GetField("mouse_position", hidden).SetValue(args, at)
+                    Dim events = CType(GetType(System.Windows.Forms.HtmlDocument).GetProperty("Events", hidden).GetValue(h.Target), System.ComponentModel.EventHandlerList)
+                    Engine.Raise(events(GetType(System.Windows.Forms.HtmlDocument).GetField(name & "Event", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)), h.Target, args)
+                End If
+            Next
         End Sub
 
         Public ReadOnly Property TagName As String Implements IElement.TagName

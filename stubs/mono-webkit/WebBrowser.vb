@@ -232,7 +232,7 @@ Namespace Mono.WebKit
             Dim address = u.AbsoluteUri
             Dim mark = navs.Count
             Dim started As New LoadStartedEventArgs(address, "")
-            RaiseEvent LoadStarted(Me, started)
+            Raise(LoadStartedEvent, Me, started)
             Dim cancel = started.Cancel OrElse (navs.Count > mark AndAlso navs(mark).Cancel)
             navs.RemoveRange(mark, navs.Count - mark)
             If cancel Then
@@ -252,13 +252,13 @@ Namespace Mono.WebKit
             ScrollY = 0
             hover = Nothing
             SetReady()
-            RaiseEvent SecurityChanged(Me, New SecurityChangedEventArgs(If(u.Scheme = Uri.UriSchemeHttps, SecurityLevel.Secure, SecurityLevel.Insecure)))
-            RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(address))
+            Raise(SecurityChangedEvent, Me, New SecurityChangedEventArgs(If(u.Scheme = Uri.UriSchemeHttps, SecurityLevel.Secure, SecurityLevel.Insecure)))
+            Raise(LoadCommitedEvent, Me, New LoadCommitedEventArgs(address))
             HostEvent("OnDocumentTitleChanged")
             If back <> CanGoBack Then HostEvent("OnCanGoBackChanged")
             If fwd <> CanGoForward Then HostEvent("OnCanGoForwardChanged")
             If status <> "" Then SetStatus("")
-            If doc Is page Then RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(address))
+            If doc Is page Then Raise(LoadFinishedEvent, Me, New LoadFinishedEventArgs(address))
             Repaint()
             Return True
         End Function
@@ -299,12 +299,30 @@ Namespace Mono.WebKit
         ''' <summary>Raises a WinForms event that Mono's control maps from no engine event.</summary>
         Private Sub HostEvent(name As String)
             Dim m = GetType(System.Windows.Forms.WebBrowser).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance)
-            If host IsNot Nothing AndAlso m IsNot Nothing Then CType([Delegate].CreateDelegate(GetType(Action(Of EventArgs)), host, m), Action(Of EventArgs))(EventArgs.Empty)
+            If host IsNot Nothing AndAlso m IsNot Nothing Then Raise([Delegate].CreateDelegate(GetType(Action(Of EventArgs)), host, m), EventArgs.Empty)
         End Sub
+
+        ''' <summary>
+        ''' Calls each subscriber of an engine event the way the real engine's COM boundary does: an
+        ''' exception thrown by a handler ends that handler only; it is written to Console.Error in
+        ''' one line and the engine goes on as if the handler had returned. Gives the last result.
+        ''' </summary>
+        Friend Shared Function Raise(handler As [Delegate], ParamArray args As Object()) As Object
+            Dim result As Object = Nothing
+            If handler Is Nothing Then Return result
+            For Each d In handler.GetInvocationList()
+                Try
+                    result = d.DynamicInvoke(args)
+                Catch ex As TargetInvocationException
+                    Console.Error.WriteLine("mono-webkit: " & d.Method.Name & ": " & ex.InnerException.GetType().FullName & ": " & ex.InnerException.Message.Replace(vbLf, " ").Replace(vbCr, "") & " at " & ex.InnerException.TargetSite?.DeclaringType?.FullName & "." & ex.InnerException.TargetSite?.Name)
+                End Try
+            Next
+            Return result
+        End Function
 
         Private Sub SetStatus(text As String)
             status = text
-            RaiseEvent StatusChanged(Me, New StatusChangedEventArgs(text, 0))
+            Raise(StatusChangedEvent, Me, New StatusChangedEventArgs(text, 0))
         End Sub
 
         ' --- Drawing and the pointer ---
@@ -345,7 +363,7 @@ Namespace Mono.WebKit
         ''' <summary>The document's MouseMove, then StatusText shows the address of the link pointed at.</summary>
         Private Sub HostMouseMove(sender As Object, e As MouseEventArgs)
             Dim b = Under(e)
-            doc.Fire("MouseMove", Target(b))
+            doc.Fire("MouseMove", Target(b), e.Button Or Control.MouseButtons, e.Location)
             Dim link = If(b Is Nothing, Nothing, b.Link)
             If link Is hover Then Return
             hover = link
@@ -357,15 +375,15 @@ Namespace Mono.WebKit
         ''' here) and the link or field under the pointer (the document's ActiveElement).
         ''' </summary>
         Private Sub HostMouseDown(sender As Object, e As MouseEventArgs)
-            RaiseEvent Focus(Me, EventArgs.Empty)
+            Raise(FocusEvent, Me, EventArgs.Empty)
             Dim b = Under(e)
             doc.ActiveNode = If(b Is Nothing, Nothing, If(b.Link, If(b.Node.Name = "input", b.Node, Nothing)))
-            doc.Fire("MouseDown", Target(b))
+            doc.Fire("MouseDown", Target(b), e.Button Or Control.MouseButtons, e.Location)
         End Sub
 
         Private Sub HostMouseUp(sender As Object, e As MouseEventArgs)
-            doc.Fire("MouseUp", Target(Under(e)))
-            If e.Button = MouseButtons.Right Then RaiseEvent ContextMenuShown(Me, New ContextMenuEventArgs(e.X, e.Y))
+            doc.Fire("MouseUp", Target(Under(e)), e.Button Or Control.MouseButtons, e.Location)
+            If e.Button = MouseButtons.Right Then Raise(ContextMenuShownEvent, Me, New ContextMenuEventArgs(e.X, e.Y))
         End Sub
 
         ''' <summary>
@@ -374,11 +392,11 @@ Namespace Mono.WebKit
         ''' </summary>
         Private Sub HostMouseClick(sender As Object, e As MouseEventArgs)
             Dim b = Under(e)
-            doc.Fire("Click", Target(b))
+            doc.Fire("Click", Target(b), e.Button Or Control.MouseButtons, e.Location)
             If e.Button <> MouseButtons.Left OrElse b Is Nothing OrElse b.Link Is Nothing Then Return
             Dim address As Uri = Nothing
             If Not Uri.TryCreate(Resolve(b.Link), UriKind.Absolute, address) OrElse Not {"http", "https", "file", "about"}.Contains(address.Scheme) Then Return
-            If b.Link.GetAttributeValue("target", "") = "_blank" AndAlso newWindow IsNot Nothing AndAlso newWindow(Me, New CreateNewWindowEventArgs(False)) Then Return
+            If b.Link.GetAttributeValue("target", "") = "_blank" AndAlso CBool(If(Raise(newWindow, Me, New CreateNewWindowEventArgs(False)), False)) Then Return
             Go(address.AbsoluteUri)
         End Sub
 
