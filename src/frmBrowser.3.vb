@@ -41,12 +41,12 @@ Partial Public Class frmBrowser
                 Else
                     Dim Dial1 As String
                     Dial1 = InputBox("Enter a value")
-                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed1.ico")
                     ' InputBox returns an empty string on Cancel. The slot then stays empty and
                     ' the next click prompts again.
                     If Dial1 <> String.Empty Then
                         My.Settings.Speed1 = Dial1
                     End If
+                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed1.ico")
                 End If
             End If
         End If
@@ -57,10 +57,10 @@ Partial Public Class frmBrowser
                 Else
                     Dim Dial2 As String
                     Dial2 = InputBox("Enter a value")
-                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed2.ico")
                     If Dial2 <> String.Empty Then
                         My.Settings.Speed2 = Dial2
                     End If
+                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed2.ico")
                 End If
             End If
         End If
@@ -71,10 +71,10 @@ Partial Public Class frmBrowser
                 Else
                     Dim Dial3 As String
                     Dial3 = InputBox("Enter a value")
-                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed3.ico")
                     If Dial3 <> String.Empty Then
                         My.Settings.Speed3 = Dial3
                     End If
+                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed3.ico")
                 End If
             End If
         End If
@@ -85,10 +85,10 @@ Partial Public Class frmBrowser
                 Else
                     Dim Dial4 As String
                     Dial4 = InputBox("Enter a value")
-                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed4.ico")
                     If Dial4 <> String.Empty Then
                         My.Settings.Speed4 = Dial4
                     End If
+                    My.Computer.Network.DownloadFile("http://" & FireWebBrowser.Document.Domain & "/favicon.ico", "\User Data\Speed Dial\Speed4.ico")
                 End If
             End If
         End If
