@@ -43,7 +43,7 @@ Partial Public Class frmBrowser
     End Sub
 
     Private Sub Addressbar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Addressbar.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter And Not e.Control Then
             FireWebBrowser.Navigate(Addressbar.Text)
             ContextMenuStrip7.Items.Add(Addressbar.Text)
         End If
