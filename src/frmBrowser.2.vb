@@ -106,7 +106,7 @@ Partial Public Class frmBrowser
         Next
         For Each s As String In My.Settings.TrackingSites
             If e.Url.ToString.Contains(s) Then
-
+                e.Cancel = True
                 Me.FireWebBrowser.DocumentText = "<html><title>Tracking Site</title><body bgcolor=orange><h1>This is a Tracking Site.</h1></body></html>"
             End If
         Next

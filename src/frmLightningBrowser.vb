@@ -142,7 +142,7 @@ Partial Public Class frmLightningBrowser
 
             For Each tracksi As String In My.Settings.TrackingSites
                 If e.Uri.ToString.Contains(tracksi) Then
-
+                    e.Cancel = True
                     GeckoWebBrowser1.LoadHtml("<html><title>Tracking Site</title><body bgcolor=orange><h1>This is a Tracking Site.</h1></body></html>")
 
                 End If
