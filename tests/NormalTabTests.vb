@@ -58,7 +58,9 @@ Public Class NormalTabTests
                            Assert.StartsWith("J3 Page - ", Program.Window().Text)
                            Assert.Equal(pages.Root & "j3.html", tab.Addressbar.Text)
                            Assert.Equal(pages.Root & "j3.html", File.ReadAllText(Path.Combine(History, "J3 Page.fwh")))
-                           Assert.Contains(pages.Root & "j3.html", Program.Settings.Autocomplete.Cast(Of String))
+                           Dim later As frmBrowser = NewTab()
+                           later.Close()
+                           Assert.Contains(pages.Root & "j3.html", later.Addressbar.AutoCompleteCustomSource.Cast(Of String))
                            tab.Addressbar.Text = pages.Root & "j3b.html"
                            tab.GoToolStripMenuItem.PerformClick()
                            Assert.Equal("J3 Other", tab.Text)
