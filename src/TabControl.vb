@@ -34,6 +34,9 @@ Public Class TabControl
         Strip.Dock = DockStyle.Top
         Strip.Height = 28
         Pages.Dock = DockStyle.Fill
+        ' Never zero-sized: Mono maps a hosted form again when it grows from zero size, and the
+        ' form's VisibleChanged then sets its bounds again, endlessly (full screen sets Height = 0).
+        Pages.MinimumSize = New Size(1, 1)
         Controls.Add(Pages)
         Controls.Add(Strip)
         m_TabPages = New TabPageCollection(Me)
