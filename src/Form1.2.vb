@@ -62,7 +62,7 @@ Partial Public Class Form1
         ' GetFiles throws if this folder does not exist.
         Dim Downloads As New DirectoryInfo(Application.StartupPath & "\User Data\History\")
         For Each files As FileInfo In Downloads.GetFiles()
-            Dim Website As String() = Split(files.OpenText.ReadToEnd, "=")
+            Dim Website As String() = Split(File.ReadAllText(files.FullName), "=")
             Dim Web As String = Website(UBound(Website)).ToString
             My.Settings.LastSession.Add(Web)
         Next
