@@ -9,6 +9,9 @@ Public Module Ui
     Private Anchor As Form
 
     Private Sub Start()
+        ' The tests never reach past this machine: every address but loopback goes to a closed
+        ' port (the program opens its command line, here the runner's, in its first tab).
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9/", False, {"127\.0\.0\.1"})
         Dim ready As New ManualResetEvent(False)
         Dim thread As New Thread(Sub()
                                      Anchor = New Form With {.ShowInTaskbar = False}
