@@ -39,7 +39,7 @@ Namespace Gecko
 
         Public ReadOnly Property Links As List(Of GeckoHtmlElement)
             Get
-                Return Html.DocumentNode.Descendants().Where(Function(n) (n.Name = "a" OrElse n.Name = "area") AndAlso n.Attributes("href") IsNot Nothing).Select(AddressOf Wrap).ToList()
+                Return Pages.Links(Html).Select(AddressOf Wrap).ToList()
             End Get
         End Property
 

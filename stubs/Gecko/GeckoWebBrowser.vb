@@ -4,8 +4,6 @@
 ' text, with each link, image, form field and submit button on a line of its own. It runs no
 ' scripts and no CSS. Only the members the program calls are here.
 Imports System.ComponentModel
-Imports HtmlDocument = HtmlAgilityPack.HtmlDocument
-Imports System.Text
 Imports System.Text.RegularExpressions
 
 Namespace Gecko
@@ -35,6 +33,7 @@ Namespace Gecko
         Private Shared ReadOnly Blocks As String() = {"p", "div", "br", "hr", "h1", "h2", "h3", "h4", "h5", "h6", "li", "ul", "ol", "dl", "dt", "dd", "tr", "table", "form", "blockquote", "pre", "section", "article", "header", "footer", "nav", "aside", "main", "center", "fieldset"}
         Private Shared ReadOnly Fields As String() = {"text", "password", "email", "search", "tel", "url", "number"}
         Private Const PageMargin As Integer = 8
+        Private Const ProblemTitle As String = "Problem loading page"
 
         Private lines As New List(Of Line)
         Private pending As Line
@@ -59,8 +58,7 @@ Namespace Gecko
 
         Public ReadOnly Property DocumentTitle As String
             Get
-                Dim title = Document.Html.DocumentNode.SelectSingleNode("//title")
-                Return If(title Is Nothing, "", Clean(title.InnerText).Trim())
+                Return Pages.Title(Document.Html)
             End Get
         End Property
 
@@ -87,7 +85,7 @@ Namespace Gecko
             If File.Exists(url) Then
                 target = New Uri(Path.GetFullPath(url))
             ElseIf Not Uri.TryCreate(url, UriKind.Absolute, target) AndAlso Not Uri.TryCreate("http://" & url, UriKind.Absolute, target) Then
-                ShowPage(ErrorPage(url, "The address is not valid."), New Uri("about:blank"))
+                ShowPage(Pages.ErrorPage(ProblemTitle, url, "The address is not valid."), New Uri("about:blank"))
                 Return
             End If
             Load(target, Nothing)
@@ -115,70 +113,17 @@ Namespace Gecko
             If args.Cancel Then Return
             stopped = False
             SetStatus("Loading " & target.ToString())
-            Dim page As String
-            Try
-                page = Fetch(target, post)
-            Catch ex As Exception
-                page = ErrorPage(target.ToString(), ex.Message)
-            End Try
+            Dim page = Pages.Fetch(target, post, ProblemTitle, Function(address)
+                                                                   Dim moved As New GeckoRedirectingEventArgs(address)
+                                                                   RaiseEvent Redirecting(Me, moved)
+                                                                   Return Not (moved.Cancel OrElse stopped)
+                                                               End Function)
             If page IsNot Nothing Then ShowPage(page, target)
             SetStatus(If(page Is Nothing, "", "Done"))
         End Sub
 
-        ' Returns the page's HTML, or Nothing when a redirect was cancelled. Follows redirects itself.
-        Private Function Fetch(ByRef target As Uri, ByVal post As String) As String
-            Select Case target.Scheme
-                Case "about"
-                    Return "<html><head></head><body></body></html>"
-                Case "file"
-                    Return File.ReadAllText(target.LocalPath)
-                Case "http", "https"
-                    For hop = 1 To 20
-                        Dim request = CType(WebRequest.Create(target), HttpWebRequest)
-                        request.AllowAutoRedirect = False
-                        If post IsNot Nothing Then
-                            request.Method = "POST"
-                            request.ContentType = "application/x-www-form-urlencoded"
-                            Dim data = Encoding.UTF8.GetBytes(post)
-                            Using body = request.GetRequestStream()
-                                body.Write(data, 0, data.Length)
-                            End Using
-                        End If
-                        Dim response As HttpWebResponse
-                        Try
-                            response = request.GetResponse()
-                        Catch ex As WebException When ex.Response IsNot Nothing
-                            response = ex.Response ' error pages are shown as the server sent them
-                        End Try
-                        Using response
-                            Dim location = response.Headers("Location")
-                            If CInt(response.StatusCode) \ 100 = 3 AndAlso location IsNot Nothing Then
-                                Dim args As New GeckoRedirectingEventArgs(New Uri(target, location))
-                                RaiseEvent Redirecting(Me, args)
-                                If args.Cancel OrElse stopped Then Return Nothing
-                                target = args.Uri
-                                post = Nothing
-                                Continue For
-                            End If
-                            Dim charset = Regex.Match(response.ContentType, "charset=([\w-]+)", RegexOptions.IgnoreCase)
-                            Using reader As New StreamReader(response.GetResponseStream(), If(charset.Success, Encoding.GetEncoding(charset.Groups(1).Value), Encoding.UTF8))
-                                Return reader.ReadToEnd()
-                            End Using
-                        End Using
-                    Next
-                    Throw New WebException("Too many redirects.")
-            End Select
-            Throw New NotSupportedException("This renderer cannot load " & target.Scheme & ": addresses.")
-        End Function
-
-        Private Shared Function ErrorPage(ByVal address As String, ByVal message As String) As String
-            Return "<html><head><title>Problem loading page</title></head><body><h1>Problem loading page</h1><p>" & WebUtility.HtmlEncode(address) & "</p><p>" & WebUtility.HtmlEncode(message) & "</p></body></html>"
-        End Function
-
         Private Sub ShowPage(ByVal page As String, ByVal target As Uri)
-            Dim doc As New HtmlDocument
-            doc.LoadHtml(page)
-            If doc.DocumentNode.SelectSingleNode("//body") Is Nothing Then doc.LoadHtml("<html><body>" & page & "</body></html>")
+            Dim doc = Pages.Parse(page)
             source = page
             _Url = target
             _Document = New GeckoDomDocument(Me, doc, target)
@@ -218,10 +163,6 @@ Namespace Gecko
             AutoScrollMinSize = New Size(0, pageSize.Height)
             Invalidate()
         End Sub
-
-        Private Shared Function Clean(ByVal text As String) As String
-            Return Regex.Replace(HtmlEntity.DeEntitize(text), "\s+", " ")
-        End Function
 
         Private Sub Walk(ByVal node As HtmlNode)
             Select Case node.Name
@@ -371,7 +312,7 @@ Namespace Gecko
                 selTo = i
                 Invalidate()
             End If
-            SetStatus(If(i >= 0 AndAlso lines(i).Kind = "a", Resolve(lines(i).Node.GetAttributeValue("href", "")), ""))
+            SetStatus(If(i >= 0 AndAlso lines(i).Kind = "a", Pages.Resolve(Url, lines(i).Node.GetAttributeValue("href", "")), ""))
             Cursor = If(i >= 0 AndAlso lines(i).Kind <> "text", Cursors.Hand, Cursors.Default)
         End Sub
 
@@ -382,15 +323,10 @@ Namespace Gecko
             pressed = -1
         End Sub
 
-        Private Function Resolve(ByVal href As String) As String
-            Dim target As Uri = Nothing
-            Return If(Uri.TryCreate(Url, HtmlEntity.DeEntitize(href), target), target.AbsoluteUri, href)
-        End Function
-
         Private Sub Activate(ByVal ln As Line)
             Select Case ln.Kind
                 Case "a"
-                    Dim target = Resolve(ln.Node.GetAttributeValue("href", ""))
+                    Dim target = Pages.Resolve(Url, ln.Node.GetAttributeValue("href", ""))
                     If ln.Node.GetAttributeValue("target", "") <> "_blank" Then
                         Navigate(target)
                         Return
@@ -435,7 +371,7 @@ Namespace Gecko
                 If (type = "submit" OrElse type = "image" OrElse type = "button" OrElse type = "reset" OrElse type = "file") AndAlso field IsNot button Then Continue For
                 pairs.Add(Uri.EscapeDataString(field.GetAttributeValue("name", "")) & "=" & Uri.EscapeDataString(FieldValue(field)))
             Next
-            Dim action = Resolve(form.GetAttributeValue("action", ""))
+            Dim action = Pages.Resolve(Url, form.GetAttributeValue("action", ""))
             If form.GetAttributeValue("method", "get").ToLower() = "post" Then
                 Load(New Uri(action), String.Join("&", pairs))
             Else

@@ -285,9 +285,7 @@ Namespace Mono.WebKit
 
         ''' <summary>Reads the HTML in; a page without a body gets one around its content.</summary>
         Private Sub Parse(text As String)
-            Html = New HtmlAgilityPack.HtmlDocument()
-            Html.LoadHtml(text)
-            If Html.DocumentNode.SelectSingleNode("//body") Is Nothing Then Html.LoadHtml("<html><body>" & text & "</body></html>")
+            Html = Pages.Parse(text)
             N = Html.DocumentNode
             ActiveNode = Nothing
             Changed()
@@ -423,8 +421,7 @@ Namespace Mono.WebKit
 
         Public Property Title As String Implements IDocument.Title
             Get
-                Dim t = Html.DocumentNode.SelectSingleNode("//title")
-                Return If(t Is Nothing, "", HtmlEntity.DeEntitize(t.InnerText).Trim())
+                Return Pages.Title(Html)
             End Get
             Set(value As String)
                 Dim t = Html.DocumentNode.SelectSingleNode("//title")
@@ -454,7 +451,7 @@ Namespace Mono.WebKit
 
         Public ReadOnly Property Links As IElementCollection Implements IDocument.Links
             Get
-                Return List(Html.DocumentNode.Descendants().Where(Function(n) (n.Name = "a" OrElse n.Name = "area") AndAlso n.Attributes("href") IsNot Nothing))
+                Return List(Pages.Links(Html))
             End Get
         End Property
 

@@ -6,8 +6,6 @@
 ' with HtmlAgilityPack, raises the engine events that WinForms turns into Navigating, Navigated,
 ' DocumentCompleted and StatusTextChanged, keeps a history, and draws the page's text into the
 ' control with each link and image on a line of its own. It runs no script and applies no style.
-Imports System.IO
-Imports System.Net
 Imports System.Reflection
 Imports System.Runtime.Remoting.Activation
 Imports System.Runtime.Remoting.Messaging
@@ -93,6 +91,7 @@ Namespace Mono.WebKit
         ' The control's Navigating arguments, so that a cancel there stops the load.
         Private ReadOnly navs As New List(Of WebBrowserNavigatingEventArgs)
         Private status As String = ""
+        Private Const CannotTitle As String = "Internet Explorer cannot display the webpage" ' the error page's, as on Windows
         Private hover As HtmlAgilityPack.HtmlNode
         Friend ViewW, ViewH, ScrollY As Integer
         Friend Font As Font = Control.DefaultFont
@@ -227,7 +226,7 @@ Namespace Mono.WebKit
             Dim u As Uri = Nothing
             If Not Uri.TryCreate(url, UriKind.Absolute, u) AndAlso Not Uri.TryCreate("http://" & url, UriKind.Absolute, u) Then
                 u = New Uri("about:blank")
-                html = ErrorPage(url)
+                html = Pages.ErrorPage(CannotTitle, url, "The address is not valid.")
             End If
             Dim address = u.AbsoluteUri
             Dim mark = navs.Count
@@ -247,7 +246,7 @@ Namespace Mono.WebKit
             Else
                 pos = index
             End If
-            Dim page As New Doc(Me, address, If(html, Fetch(u)))
+            Dim page As New Doc(Me, address, If(html, Pages.Fetch(u, Nothing, CannotTitle)))
             doc = page
             ScrollY = 0
             hover = Nothing
@@ -261,27 +260,6 @@ Namespace Mono.WebKit
             If doc Is page Then Raise(LoadFinishedEvent, Me, New LoadFinishedEventArgs(address))
             Repaint()
             Return True
-        End Function
-
-        Private Function Fetch(u As Uri) As String
-            Try
-                If u.IsFile Then Return File.ReadAllText(u.LocalPath)
-                If u.Scheme = "about" Then Return ""
-                Using response = HttpWebRequest.Create(u).GetResponse(), reader As New StreamReader(response.GetResponseStream())
-                    Return reader.ReadToEnd()
-                End Using
-            Catch ex As System.Exception
-                Dim answer = TryCast(ex, WebException)?.Response
-                If answer Is Nothing Then Return ErrorPage(ex.Message)
-                Using reader As New StreamReader(answer.GetResponseStream())
-                    Return reader.ReadToEnd()
-                End Using
-            End Try
-        End Function
-
-        ''' <summary>The page shown when nothing could be fetched, under the title the Windows engine uses.</summary>
-        Private Function ErrorPage(message As String) As String
-            Return "<html><head><title>Internet Explorer cannot display the webpage</title></head><body><h1>Cannot display the webpage</h1><p>" & WebUtility.HtmlEncode(message) & "</p></body></html>"
         End Function
 
         ''' <summary>
@@ -367,7 +345,7 @@ Namespace Mono.WebKit
             Dim link = If(b Is Nothing, Nothing, b.Link)
             If link Is hover Then Return
             hover = link
-            SetStatus(If(link Is Nothing, "", Resolve(link)))
+            SetStatus(If(link Is Nothing, "", Pages.Resolve(New Uri(doc.Address), link.GetAttributeValue("href", ""))))
         End Sub
 
         ''' <summary>
@@ -395,7 +373,7 @@ Namespace Mono.WebKit
             doc.Fire("Click", Target(b), e.Button Or Control.MouseButtons, e.Location)
             If e.Button <> MouseButtons.Left OrElse b Is Nothing OrElse b.Link Is Nothing Then Return
             Dim address As Uri = Nothing
-            If Not Uri.TryCreate(Resolve(b.Link), UriKind.Absolute, address) OrElse Not {"http", "https", "file", "about"}.Contains(address.Scheme) Then Return
+            If Not Uri.TryCreate(Pages.Resolve(New Uri(doc.Address), b.Link.GetAttributeValue("href", "")), UriKind.Absolute, address) OrElse Not {"http", "https", "file", "about"}.Contains(address.Scheme) Then Return
             If b.Link.GetAttributeValue("target", "") = "_blank" AndAlso CBool(If(Raise(newWindow, Me, New CreateNewWindowEventArgs(False)), False)) Then Return
             Go(address.AbsoluteUri)
         End Sub
@@ -405,12 +383,6 @@ Namespace Mono.WebKit
             ScrollY = Math.Max(0, Math.Min(doc.Height - ViewH, ScrollY - (e.Delta \ 120) * 3 * LineHeight))
             Repaint()
         End Sub
-
-        Private Function Resolve(link As HtmlAgilityPack.HtmlNode) As String
-            Dim href = HtmlAgilityPack.HtmlEntity.DeEntitize(link.GetAttributeValue("href", "")).Trim()
-            Dim u As Uri = Nothing
-            Return If(Uri.TryCreate(New Uri(doc.Address), href, u), u.AbsoluteUri, href)
-        End Function
     End Class
 
 End Namespace
