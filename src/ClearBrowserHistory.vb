@@ -1,16 +1,15 @@
 Public Class ClearBrowserHistory
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ClearHistory.Checked = True Then
-            ' Kill throws when no .fwh file matches, so an empty folder ends this handler before
-            ' the later ticked boxes are cleared.
-            Kill(Application.StartupPath + "\User Data\History\*.fwh")
+            ' Kill throws when no .fwh file matches, so it runs only when Dir finds one.
+            If Dir(Application.StartupPath + "\User Data\History\*.fwh") <> "" Then Kill(Application.StartupPath + "\User Data\History\*.fwh")
         End If
         If ClearSearchHistory.Checked = True Then
             My.Settings.SearchHistory.Clear()
         End If
         If ClearBookmarks.Checked = True Then
             ' The same empty-folder rule applies to bookmarks.
-            Kill(Application.StartupPath + "\User Data\Bookmarks\*.fwbook")
+            If Dir(Application.StartupPath + "\User Data\Bookmarks\*.fwbook") <> "" Then Kill(Application.StartupPath + "\User Data\Bookmarks\*.fwbook")
             My.Settings.BmURL.Clear()
             My.Settings.BmTitle.Clear()
         End If

@@ -140,9 +140,8 @@ Partial Public Class frmBrowser
 
         Next
         ' InStr returns the 1-based position of "ads", or 0 if it is absent, and a nonzero result
-        ' counts as True. CompareMethod.Text ignores case, so "ADS" and "uploads" also match. The
-        ' test reads FireWebBrowser.Url, the address being left, not e.Url.
-        If InStr(1, FireWebBrowser.Url.ToString(), "ads", CompareMethod.Text) Then
+        ' counts as True. CompareMethod.Text ignores case, so "ADS" and "uploads" also match.
+        If InStr(1, e.Url.ToString(), "ads", CompareMethod.Text) Then
             e.Cancel = True
         End If
     End Sub

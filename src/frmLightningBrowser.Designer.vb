@@ -372,7 +372,6 @@ Partial Class frmLightningBrowser
         '
         'frmLightningBrowser
         '
-        Me.AllowDrop = True
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(860, 500)

@@ -110,4 +110,31 @@ Public Class BookmarkTests
                    End Try
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ClearingAnEmptyKindGoesOnToTheNextTickedKind()
+        Ui.Run(Sub()
+                   Dim history = Directory.GetFiles(Path.Combine(UserData, "History"), "*.fwh").ToDictionary(Function(f) f, Function(f) IO.File.ReadAllText(f))
+                   Dim downloads = Copy(Program.Settings.Downloads), saved = Copy(Program.Settings.DLsaved)
+                   Program.Settings.Downloads.Add("j11 download")
+                   Try
+                       For Each file In history.Keys
+                           IO.File.Delete(file)
+                       Next
+                       Program.Window().ClearBrowsingHistoryToolStripMenuItem1.PerformClick()
+                       Dim clear As ClearBrowserHistory = Program.Forms.ClearBrowserHistory
+                       clear.ClearHistory.Checked = True
+                       clear.ClearDownloads.Checked = True
+                       clear.Button1.PerformClick()
+                       Assert.Empty(Program.Settings.Downloads)
+                   Finally
+                       Program.Forms.ClearBrowserHistory.Close()
+                       For Each kept In history
+                           IO.File.WriteAllText(kept.Key, kept.Value)
+                       Next
+                       Restore(Program.Settings.Downloads, downloads)
+                       Restore(Program.Settings.DLsaved, saved)
+                   End Try
+               End Sub)
+    End Sub
 End Class

@@ -70,6 +70,34 @@ Public Class LightningTests
         End Sub
     End Class
 
+    ''' <summary>
+    ''' A file dropped on a toolbar button goes, as Mono's X11 drag and drop sends it, to the nearest
+    ''' control under the pointer that allows drops: the main window, which opens it in a new tab.
+    ''' </summary>
+    <Fact>
+    Public Sub FileDroppedOnTheToolbarOpensInANewTab()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "j24toolbar.html")
+        IO.File.WriteAllText(file, "<html><head><title>Toolbar Drop</title></head><body>file</body></html>")
+        Ui.Run(Sub()
+                   Program.Window().LightningModeToolStripMenuItem.PerformClick()
+                   Dim tab As frmLightningBrowser = Program.Selected()
+                   Dim target As Control = tab.Button3
+                   Do Until target.AllowDrop
+                       target = target.Parent
+                   Loop
+                   Dim drop = Dropped(DataFormats.FileDrop, {file})
+                   Try
+                       Raise(target, "OnDragEnter", drop)
+                       Raise(target, "OnDragDrop", drop)
+                       Assert.Equal("Toolbar Drop", Program.Selected().Text)
+                   Finally
+                       If Program.Selected() IsNot tab Then Program.Selected().Close()
+                       tab.Close()
+                       IO.File.Delete(file)
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub BarsNavigateOnEnterAndTakeWhatIsDropped()
         Dim file As String = Path.Combine(Path.GetTempPath(), "j8drop.html")

@@ -47,6 +47,29 @@ Public Class ProtectionTests
     End Sub
 
     <Fact>
+    Public Sub NormalTabRefusesAnAddressWithAdsAndStillOpensTheNext()
+        Using pages As New Pages
+            pages("uploads.html") = "<html><head><title>Uploads</title></head><body>ads</body></html>"
+            pages("j6next.html") = "<html><head><title>Next</title></head><body>next</body></html>"
+            Ui.Run(Sub()
+                       Program.Click(Program.Window().Addtab)
+                       Dim tab As frmBrowser = CType(Program.Selected(), frmBrowser)
+                       Dim enter = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                       Try
+                           tab.Addressbar.Text = pages.Root & "uploads.html"
+                           enter.Invoke(tab.Addressbar, {New KeyEventArgs(Keys.Enter)})
+                           Assert.False(pages.WasAsked("uploads.html"))
+                           tab.Addressbar.Text = pages.Root & "j6next.html"
+                           enter.Invoke(tab.Addressbar, {New KeyEventArgs(Keys.Enter)})
+                           Assert.Equal("Next", tab.Text)
+                       Finally
+                           tab.Close()
+                       End Try
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LightningTabWithProtectionOnShowsTheWarningForEachList()
         Ui.Run(Sub()
                    Dim protection As Boolean = Program.Settings.SiteProtection
