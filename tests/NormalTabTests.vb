@@ -199,7 +199,7 @@ Public Class NormalTabTests
     Public Sub LinkImageAndBarMenusActOnWhatTheyName()
         Ui.Run(Sub()
                    Using pages As New Pages
-                       pages("j13.html") = "<html><head><title>J13 Page</title></head><body><a href=""" & pages.Root & "j13b.html"">Linked words</a><img src=""" & pages.Root & "j13.png""></body></html>"
+                       pages("j13.html") = "<html><head><title>J13 Page</title></head><body><a href=""/j13b.html"">Linked words</a><img src=""j13.png""></body></html>"
                        pages("j13b.html") = "<html><head><title>J13 B</title></head><body>b</body></html>"
                        Dim tab As frmBrowser = NewTab()
                        Try

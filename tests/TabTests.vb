@@ -110,6 +110,31 @@ Public Class TabTests
     End Sub
 
     <Fact>
+    Public Sub AModalWindowLeavesEachTabsPageAndTheTitle()
+        Using pages As New Pages
+            pages("first.html") = "<html><head><title>First</title></head><body>1</body></html>"
+            pages("second.html") = "<html><head><title>Second</title></head><body>2</body></html>"
+            Ui.Run(Sub()
+                       Dim tabs As New List(Of Form)
+                       Try
+                           For Each page In {"first.html", "second.html"}
+                               Program.Click(Program.Window().Addtab)
+                               tabs.Add(Program.Selected())
+                               Go(tabs.Last(), pages.Root & page)
+                           Next
+                           Dim asked As Integer = pages.Asked.Count
+                           Ui.Answer(DialogResult.OK)
+                           MsgBox("modal")
+                           Assert.Equal(asked, pages.Asked.Count)
+                           Assert.StartsWith("Second - ", Program.Window().Text)
+                       Finally
+                           tabs.ForEach(Sub(tab) tab.Close())
+                       End Try
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NewWindowOpensAnotherWindowWithATab()
         Ui.Run(Sub()
                    Dim window As Form1 = Program.Window()

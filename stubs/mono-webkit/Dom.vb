@@ -115,8 +115,11 @@ Namespace Mono.WebKit
             End Get
         End Property
 
+        ''' <summary>As the hosted engine does, href and src are given resolved against the page's address.</summary>
         Public Function GetAttribute(name As String) As String Implements IElement.GetAttribute
-            Return HtmlEntity.DeEntitize(N.GetAttributeValue(name, ""))
+            Dim value = N.GetAttributeValue(name, "")
+            If N.Attributes.Contains(name) AndAlso {"href", "src"}.Contains(name.ToLowerInvariant()) Then Return Pages.Resolve(New Uri(D.Address), value)
+            Return HtmlEntity.DeEntitize(value)
         End Function
 
         Public Sub SetAttribute(name As String, value As String) Implements IElement.SetAttribute

@@ -189,8 +189,20 @@ Namespace Mono.WebKit
             If pos >= 0 Then Open(hist(pos)(0), hist(pos)(1), pos)
         End Sub
 
+        ''' <summary>
+        ''' Mono's Control.OnEnabledChanged calls Refresh, which Mono's WebBrowser makes a reload after
+        ''' dropping its document, so every modal window would reload each tab. The hosted engine only
+        ''' repaints there; so does this, with the page shown made the control's document again.
+        ''' </summary>
         Public Sub Reload(opt As ReloadOption) Implements INavigation.Reload
-            Reload()
+            Dim frames = New StackTrace().GetFrames().Select(Function(f) f.GetMethod()).ToList()
+            Dim refresh = frames.FindIndex(Function(m) m.DeclaringType Is GetType(System.Windows.Forms.WebBrowser) AndAlso m.Name = "Refresh" AndAlso m.GetParameters().Length = 0)
+            If refresh >= 0 AndAlso refresh + 1 < frames.Count AndAlso frames(refresh + 1).Name = "OnEnabledChanged" Then
+                SetReady()
+                Repaint()
+            Else
+                Reload()
+            End If
         End Sub
 
         ''' <summary>Loads are synchronous, so there is never one to stop.</summary>
