@@ -2,6 +2,13 @@ Namespace My
 
     Partial Friend Class MyApplication
 
+        ''' <summary>
+        ''' Opens the display before the single-instance check: after its failed connect to the
+        ''' pipe that a killed or ended run leaves behind, Mono at times cannot open the display.
+        ''' </summary>
+        Shared Sub New()
+            Dim display As Screen = Screen.PrimaryScreen
+        End Sub
 
         ''' <summary>
         ''' Runs in the open instance on relaunch; each command-line address gets a new tab.

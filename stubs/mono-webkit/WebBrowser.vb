@@ -100,13 +100,18 @@ Namespace Mono.WebKit
             newWindow = CType([Delegate].Combine(newWindow, handler), CreateNewWindowEventHandler)
         End Sub
 
-        ''' <summary>Mono hands over the control's own window; the page is painted on it.</summary>
+        ''' <summary>
+        ''' Mono hands over the control's own window; the page is painted on it. A control that is
+        ''' never disposed (a program ending by End) is not finalized: its finalizer would call
+        ''' Shutdown through the proxy, which Mono cannot do while the program ends.
+        ''' </summary>
         Public Function Load(handle As IntPtr, width As Integer, height As Integer) As Boolean
             host = TryCast(Control.FromHandle(handle), System.Windows.Forms.WebBrowser)
             ViewW = width
             ViewH = height
             doc = New Doc(Me, "about:blank", "")
             If host IsNot Nothing Then
+                GC.SuppressFinalize(host)
                 Font = host.Font
                 AddHandler host.Navigating, Sub(s, e)
                                                 navs.Add(e)
