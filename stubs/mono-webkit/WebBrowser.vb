@@ -117,6 +117,9 @@ Namespace Mono.WebKit
                                                 navs.Add(e)
                                                 SetReady()
                                             End Sub
+                ' The hosted engine takes Ctrl+O and Ctrl+F itself, so they reach the page and not the
+                ' window's menu, whose Open and Find send them to the page again.
+                AddHandler host.PreviewKeyDown, Sub(s, e) e.IsInputKey = e.IsInputKey OrElse e.KeyData = (Keys.Control Or Keys.O) OrElse e.KeyData = (Keys.Control Or Keys.F)
                 Listen("Paint", New PaintEventHandler(AddressOf HostPaint))
                 Listen("MouseMove", New MouseEventHandler(AddressOf HostMouseMove))
                 Listen("MouseDown", New MouseEventHandler(AddressOf HostMouseDown))
