@@ -54,13 +54,12 @@ Public Class ProtectionTests
             Ui.Run(Sub()
                        Program.Click(Program.Window().Addtab)
                        Dim tab As frmBrowser = CType(Program.Selected(), frmBrowser)
-                       Dim enter = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                        Try
                            tab.Addressbar.Text = pages.Root & "uploads.html"
-                           enter.Invoke(tab.Addressbar, {New KeyEventArgs(Keys.Enter)})
+                           LightningTests.Raise(tab.Addressbar, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                            Assert.False(pages.WasAsked("uploads.html"))
                            tab.Addressbar.Text = pages.Root & "j6next.html"
-                           enter.Invoke(tab.Addressbar, {New KeyEventArgs(Keys.Enter)})
+                           LightningTests.Raise(tab.Addressbar, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                            Assert.Equal("Next", tab.Text)
                        Finally
                            tab.Close()
