@@ -7,16 +7,16 @@ Public Class FireWebSecureSettings
     Handles Button1.Click
         My.Settings.PhoneNumber = PhNum.Text
         My.Settings.EmailAddress = Email.Text
-        My.Settings.CardAccountNumber = CardAccountNumber.Text
-        My.Settings.CardName = CardHolderName.Text
-        My.Settings.CardValidation = CardExpiry.Text
+        My.Settings.CardAccountNumber = Protect(CardAccountNumber.Text)
+        My.Settings.CardName = Protect(CardHolderName.Text)
+        My.Settings.CardValidation = Protect(CardExpiry.Text)
         My.Settings.Country = Country.Text
         My.Settings.State = State.Text
         My.Settings.City = City.Text
         My.Settings.Pincode = Pincode.Text
         My.Settings.State = State.Text
         My.Settings.Address = Address.Text
-        My.Settings.SecurePassword = Psswrd.Text
+        My.Settings.SecurePassword = Protect(Psswrd.Text)
         My.Settings.SecureUsername = Username.Text
     End Sub
     Private Function SignOut()

@@ -4,7 +4,7 @@ Public Class FireWeb_Login
     Public openform As Form
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Username.Text = My.Settings.SecureUsername And Password.Text = My.Settings.SecurePassword Then
+        If Username.Text = My.Settings.SecureUsername And Password.Text = Unprotect(My.Settings.SecurePassword) Then
             openform.Show()
             Me.Close()
         Else

@@ -305,9 +305,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DuplicateTabToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles DuplicateTabToolStripMenuItem2.Click
-        ' The first control of the selected tab must be a WebBrowser. On a Gecko tab this cast
-        ' throws, and this handler has no error trap.
-        My.Settings.DuplicateTab = CType(TabControl1.SelectedForm.Controls.Item(0), WebBrowser).Url.ToString()
+        ' The first control of either browser kind has a Url, read at runtime by name; a tab with
+        ' no page yet has none, and its duplicate opens blank.
+        My.Settings.DuplicateTab = "" & TabControl1.SelectedForm.Controls.Item(0).Url?.ToString()
         Dim tab As New frmBrowser()
 
         TabControl1.TabPages.Add(tab)

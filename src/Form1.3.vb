@@ -151,8 +151,9 @@ Partial Public Class Form1
         ' BmURL and BmTitle are parallel lists in which one bookmark's URL and title share an
         ' index, so both must be added or removed together. Bookmarking the same page twice adds
         ' two entries.
-        My.Settings.BmURL.Add(CType(TabControl1.SelectedForm.Controls.Item(0), WebBrowser).Url.ToString)
-        My.Settings.BmTitle.Add(CType(TabControl1.SelectedForm.Controls.Item(0), WebBrowser).DocumentTitle)
+        ' Url and DocumentTitle are read at runtime by name, so both browser kinds are served.
+        My.Settings.BmURL.Add(TabControl1.SelectedForm.Controls.Item(0).Url.ToString)
+        My.Settings.BmTitle.Add(TabControl1.SelectedForm.Controls.Item(0).DocumentTitle)
     End Sub
 
     Private Sub HomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeToolStripMenuItem.Click
@@ -392,6 +393,8 @@ Partial Public Class Form1
 
     Private Sub ReopenClosedTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReopenClosedTabToolStripMenuItem.Click
         Dim index As Integer = 0
+        ' The shortcut still reaches this item when no tab has been closed.
+        If ListBox1.Items.Count = 0 Then Exit Sub
         Dim frmBr As New frmLightningBrowser
         For Each tabcount As String In My.Settings.tabcount
             If TabControl1.TabPages.Count <> tabcount Then
@@ -401,8 +404,7 @@ Partial Public Class Form1
             End If
         Next
         TabControl1.TabPages.Add(frmBr)
-        ' This always takes the first entry of ListBox1. If the list is empty, this line throws,
-        ' and the new tab has already been added above.
+        ' This always takes the first entry of ListBox1.
         My.Settings.ReOpenTab = ListBox1.Items(index).ToString
         frmBr.GeckoWebBrowser1.Navigate(My.Settings.ReOpenTab)
         ' Selecting index 0 and then removing the selected item drops exactly the entry just

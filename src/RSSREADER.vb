@@ -4,7 +4,7 @@ Public Class RSSREADER
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim feedItem As RssItem = DirectCast(ListBox1.SelectedItem, RssItem)
-        RSSBrowser.DocumentText = "<html><Body bgcolor=black><H1><Font color=White>" & System.Net.WebUtility.HtmlEncode(feedItem.Title) & "</H1>" & feedItem.Description & "</font></body></html>"
+        RSSBrowser.DocumentText = "<html><Body bgcolor=black><H1><Font color=White>" & System.Net.WebUtility.HtmlEncode(feedItem.Title) & "</H1>" & System.Net.WebUtility.HtmlEncode(feedItem.Description) & "</font></body></html>"
         Label2.Text = "Title : " & feedItem.Title
         Label3.Text = "Author : " & feedItem.Author
         Label4.Text = "Date : " & feedItem.PubDate

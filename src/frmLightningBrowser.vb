@@ -47,9 +47,16 @@ Partial Public Class frmLightningBrowser
                 e.Cancel = True
                 GeckoWebBrowser1.Navigate("about:blank")
                 feedUrl = e.Uri.ToString
-                Dim rssfeed As Rss.RssFeed = Rss.RssFeed.Read(feedUrl)
+                Dim channel As Rss.RssChannel
+                Try
+                    Dim rssfeed As Rss.RssFeed = Rss.RssFeed.Read(feedUrl)
 
-                Dim channel As Rss.RssChannel = rssfeed.Channels(0)
+                    channel = rssfeed.Channels(0)
+                Catch ex As Exception
+                    ' No feed with a channel could be read from this address.
+                    GeckoWebBrowser1.LoadHtml("<HTML><BODY BGCOLOR=ORANGE><H1>FireWeb - Error Loading Page</H1></body></html>")
+                    Exit Sub
+                End Try
 
                 Dim reader As New RSSREADER
                 Form1.TabControl1.TabPages.Add(reader)
@@ -74,9 +81,16 @@ Partial Public Class frmLightningBrowser
                 GeckoWebBrowser1.Navigate("about:blank")
 
                 feedUrl = e.Uri.ToString
-                Dim rssfeed As Rss.RssFeed = Rss.RssFeed.Read(feedUrl)
+                Dim channel As Rss.RssChannel
+                Try
+                    Dim rssfeed As Rss.RssFeed = Rss.RssFeed.Read(feedUrl)
 
-                Dim channel As Rss.RssChannel = rssfeed.Channels(0)
+                    channel = rssfeed.Channels(0)
+                Catch ex As Exception
+                    ' No feed with a channel could be read from this address.
+                    GeckoWebBrowser1.LoadHtml("<HTML><BODY BGCOLOR=ORANGE><H1>FireWeb - Error Loading Page</H1></body></html>")
+                    Exit Sub
+                End Try
 
                 Dim reader As New RSSREADER
                 Form1.TabControl1.TabPages.Add(reader)
@@ -317,7 +331,7 @@ Partial Public Class frmLightningBrowser
         If Me.CheckBox1.Checked = True Then
             My.Settings.EnableSiteFill = True
             My.Settings.UsernameFill = Me.Username.Text
-            My.Settings.PasswordFill = Me.Password.Text
+            My.Settings.PasswordFill = Protect(Me.Password.Text)
             My.Settings.AutoFillSite = Me.ComboBox1.Text
 
         Else
@@ -347,7 +361,7 @@ Partial Public Class frmLightningBrowser
 
                 My.Settings.UsernameFill = CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Email").GetAttribute("value")
 
-                My.Settings.PasswordFill = CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Passwd").GetAttribute("value")
+                My.Settings.PasswordFill = Protect(CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Passwd").GetAttribute("value"))
 
             End If
 
@@ -362,7 +376,7 @@ Partial Public Class frmLightningBrowser
                 If Me.GeckoWebBrowser1.Document.Domain.StartsWith("accounts.google.com") Then
 
                     CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Email").SetAttribute("value", My.Settings.UsernameFill)
-                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Passwd").SetAttribute("value", My.Settings.PasswordFill)
+                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Passwd").SetAttribute("value", Unprotect(My.Settings.PasswordFill))
 
                 End If
 
@@ -373,7 +387,7 @@ Partial Public Class frmLightningBrowser
                 If Me.GeckoWebBrowser1.Document.Domain.StartsWith("login.yahoo.com") Then
 
                     CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("username").SetAttribute("value", My.Settings.UsernameFill)
-                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Passwd").SetAttribute("value", My.Settings.PasswordFill)
+                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("Passwd").SetAttribute("value", Unprotect(My.Settings.PasswordFill))
 
                 End If
 
@@ -383,7 +397,7 @@ Partial Public Class frmLightningBrowser
                 If Me.GeckoWebBrowser1.Document.Domain.StartsWith("login.live.com") Then
 
                     CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("i0116").SetAttribute("value", My.Settings.UsernameFill)
-                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("i0118").SetAttribute("value", My.Settings.PasswordFill)
+                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("i0118").SetAttribute("value", Unprotect(My.Settings.PasswordFill))
                 End If
             End If
 
@@ -392,7 +406,7 @@ Partial Public Class frmLightningBrowser
                 If Me.GeckoWebBrowser1.Document.Domain.StartsWith("www.facebook.com") Then
 
                     CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("email").SetAttribute("value", My.Settings.UsernameFill)
-                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("pass").SetAttribute("value", My.Settings.PasswordFill)
+                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("pass").SetAttribute("value", Unprotect(My.Settings.PasswordFill))
 
                 End If
             End If
@@ -403,7 +417,7 @@ Partial Public Class frmLightningBrowser
                 If Me.GeckoWebBrowser1.Document.Domain.StartsWith("twitter.com") Then
 
                     CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("signin-email").SetAttribute("value", My.Settings.UsernameFill)
-                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("signin-password").SetAttribute("value", My.Settings.PasswordFill)
+                    CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementById("signin-password").SetAttribute("value", Unprotect(My.Settings.PasswordFill))
 
                 End If
             End If

@@ -200,6 +200,7 @@ Public Class LightningTests
                            tab.Password.Text = "secret"
                            tab.CheckBox1.Checked = True
                            tab.Button3.PerformClick()
+                           Assert.DoesNotContain("secret", Program.Settings.PasswordFill)
                            tab.Button17.PerformClick()
                            Dim document = CType(tab.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument)
                            Assert.Equal("someone", document.GetElementById("Email").GetAttribute("value"))

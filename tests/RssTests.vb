@@ -4,7 +4,7 @@ Public Class RssTests
     Private Shared Function Feed(root As String) As String
         Return "<?xml version=""1.0""?><rss version=""2.0""><channel><title>J15 Feed</title>" &
                "<item><title>First Story</title><description>first body</description><link>" & root & "one.html</link></item>" &
-               "<item><title>Second Story</title><description>second body</description><author>writer@example.org</author><link>" & root & "two.html</link><guid>j15-2</guid></item>" &
+               "<item><title>Second Story</title><description>&lt;script&gt;second()&lt;/script&gt;second body</description><author>writer@example.org</author><link>" & root & "two.html</link><guid>j15-2</guid></item>" &
                "</channel></rss>"
     End Function
 
@@ -44,6 +44,7 @@ Public Class RssTests
                            Assert.Equal("Author : writer@example.org", shown.Label3.Text)
                            Assert.Equal("Link : " & pages.Root & "two.html", shown.Label5.Text)
                            Assert.Contains("second body", shown.RSSBrowser.DocumentText)
+                           Assert.DoesNotContain("<script>", shown.RSSBrowser.DocumentText)
                            shown.Close()
                        Finally
                            timer.Dispose()
@@ -57,8 +58,12 @@ Public Class RssTests
     Public Sub FeedAddressInALightningTabAndTheRssReaderWindowOpenTheReader()
         Using pages As New Pages
             pages("j15.xml") = Feed(pages.Root)
+            pages("j15note.xml") = "<?xml version=""1.0""?><note>not a feed</note>"
             Ui.Run(Sub()
-                       Dim tab = LightningTests.OpenLightning(pages.Root & "j15.xml")
+                       Dim tab = LightningTests.OpenLightning(pages.Root & "j15note.xml")
+                       Assert.Same(tab, Program.Selected())
+                       tab.Close()
+                       tab = LightningTests.OpenLightning(pages.Root & "j15.xml")
                        Try
                            Dim shown = Reader()
                            Assert.Equal(2, shown.ListBox1.Items.Count)

@@ -34,20 +34,22 @@ Public Class SecureTests
                        SignIn(Program.Settings.SecureUsername, Program.Settings.SecurePassword)
                        Dim secure As FireWebSecureSettings = Program.Forms.FireWebSecureSettings
                        Assert.True(secure.Visible)
-                       secure.PhNum.Text = "5551234"
-                       secure.CardAccountNumber.Text = "12345678"
+                       secure.PhNum.Text = "9876543210"
+                       secure.CardAccountNumber.Text = "4111111111111111"
                        secure.CardExpiry.Text = "2030-12-31"
                        secure.Pincode.Text = "411001"
                        secure.City.Text = "Pune"
                        secure.Username.Text = "j18user"
                        secure.Psswrd.Text = "j18pass"
                        secure.Button1.PerformClick()
+                       Assert.DoesNotContain("4111111111111111", Program.Settings.CardAccountNumber)
+                       Assert.DoesNotContain("j18pass", Program.Settings.SecurePassword)
                        secure.Button2.PerformClick()
                        window.FillDataFromFireWebSecureToolStripMenuItem.PerformClick()
                        SignIn("j18user", "j18pass")
                        Dim fill As FillDataFromSecure = Program.Forms.FillDataFromSecure
                        Dim shown = fill.ListView1.Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
-                       Assert.Equal({"5551234", "12345678", "Pune", "411001"}, {shown("Phone Number"), shown("Card Account Number"), shown("City"), shown("Pin/Zip Code")})
+                       Assert.Equal({"9876543210", "4111111111111111", "2030-12-31", "Pune", "411001"}, {shown("Phone Number"), shown("Card Account Number"), shown("Card Validation Expiry"), shown("City"), shown("Pin/Zip Code")})
                        fill.Close()
                    Finally
                        PutBack(kept)

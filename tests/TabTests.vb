@@ -59,8 +59,12 @@ Public Class TabTests
                        window.DuplicateTabToolStripMenuItem1.PerformClick()
                        Dim copy As frmBrowser = Program.Selected()
                        Assert.Equal(pages.Root & "shared.html", copy.FireWebBrowser.Url.ToString())
-                       window.CloseTabToolStripMenuItem2.PerformClick()
-                       window.CloseTabToolStripMenuItem2.PerformClick()
+                       LightningTests.OpenLightning(pages.Root & "shared.html")
+                       window.DuplicateTabToolStripMenuItem1.PerformClick()
+                       Assert.Equal(pages.Root & "shared.html", Assert.IsType(Of frmBrowser)(Program.Selected()).FireWebBrowser.Url.ToString())
+                       For closing As Integer = 1 To 4
+                           window.CloseTabToolStripMenuItem2.PerformClick()
+                       Next
                        window.UltraModeToolStripMenuItem2.PerformClick()
                        Go(Program.Selected(), pages.Root & "private.html")
                        window.CloseTabToolStripMenuItem2.PerformClick()
@@ -76,6 +80,11 @@ Public Class TabTests
                        Loop
                        Assert.Equal({pages.Root & "shared.html", pages.Root & "shared.html"}, reopened.Skip(reopened.Count - 2))
                        Assert.DoesNotContain(pages.Root & "private.html", reopened)
+                       ' As before the menu first opens, the item (and its shortcut) is enabled with nothing to reopen.
+                       Dim count As Integer = window.TabControl1.TabPages.Count
+                       window.ReopenClosedTabToolStripMenuItem.Enabled = True
+                       window.ReopenClosedTabToolStripMenuItem.PerformClick()
+                       Assert.Equal(count, window.TabControl1.TabPages.Count)
                    End Sub)
         End Using
     End Sub

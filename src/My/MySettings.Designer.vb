@@ -1760,10 +1760,10 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
-        Public Property PhoneNumber() As Integer
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property PhoneNumber() As String
             Get
-                Return CType(Me("PhoneNumber"),Integer)
+                Return CType(Me("PhoneNumber"),String)
             End Get
             Set
                 Me("PhoneNumber") = value
@@ -1772,10 +1772,10 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
-        Public Property CardAccountNumber() As Integer
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property CardAccountNumber() As String
             Get
-                Return CType(Me("CardAccountNumber"),Integer)
+                Return CType(Me("CardAccountNumber"),String)
             End Get
             Set
                 Me("CardAccountNumber") = value
@@ -1820,10 +1820,10 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
-        Public Property Pincode() As Integer
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Pincode() As String
             Get
-                Return CType(Me("Pincode"),Integer)
+                Return CType(Me("Pincode"),String)
             End Get
             Set
                 Me("Pincode") = value
@@ -1844,9 +1844,9 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property CardValidation() As Date
+        Public Property CardValidation() As String
             Get
-                Return CType(Me("CardValidation"),Date)
+                Return CType(Me("CardValidation"),String)
             End Get
             Set
                 Me("CardValidation") = value
