@@ -60,7 +60,10 @@ Public Class ImageEditor
     Dim SFD As New SaveFileDialog
     SFD.Filter = "Icons|*.ico"
     If SFD.ShowDialog = Windows.Forms.DialogResult.OK Then
-      PictureBox1.Image.Save(SFD.FileName, ImageFormat.Icon)
+      ' There is no icon encoder, so the picture is written as an icon made from it.
+      Using picture As New Bitmap(PictureBox1.Image), file As New IO.FileStream(SFD.FileName, IO.FileMode.Create)
+        Icon.FromHandle(picture.GetHicon()).Save(file)
+      End Using
     End If
   End Sub
   Private Sub WmfToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WmfToolStripMenuItem.Click
@@ -102,7 +105,7 @@ Public Class ImageEditor
     Dim SFD As New SaveFileDialog
     SFD.Filter = "BMP Images|*.bmp"
     If SFD.ShowDialog = Windows.Forms.DialogResult.OK Then
-      PictureBox1.Image.Save(SFD.FileName, ImageFormat.MemoryBmp)
+      PictureBox1.Image.Save(SFD.FileName, ImageFormat.Bmp)
     End If
   End Sub
   Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
@@ -119,7 +122,8 @@ Public Class ImageEditor
     Clipboard.SetImage(PictureBox1.Image)
   End Sub
   Private Sub CopyImageLocationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyImageLocationToolStripMenuItem.Click
-    ' This is the path last opened, not where the picture was last saved.
-    Clipboard.SetText(PictureBox1.ImageLocation)
+    ' This is the path last opened, not where the picture was last saved. A picture set in code
+    ' has no path, and nothing is copied.
+    If PictureBox1.ImageLocation <> "" Then Clipboard.SetText(PictureBox1.ImageLocation)
   End Sub
 End Class

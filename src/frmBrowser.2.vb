@@ -69,9 +69,9 @@ Partial Public Class frmBrowser
         PictureBox1.Image = My.Resources.progressThrobber1
         My.Settings.CurrentPage = e.Url.ToString()
         Text = "Connecting ..."
-        ' This shows the current address, not the target. Navigated and DocumentCompleted later
-        ' replace it with the new URL.
-        Addressbar.Text = FireWebBrowser.Url.ToString()
+        ' This shows the target while it loads; Navigated and DocumentCompleted later show the
+        ' address that loaded.
+        Addressbar.Text = e.Url.ToString()
         Dim request As HttpWebRequest = HttpWebRequest.Create(e.Url.ToString())
         request.UserAgent = "User-Agent:Mozilla/5.0(Windows)Lightning Engine/1.0(KHTML/like Gecko)FireWeb/1.0 Chrome/20.0.1132.47"
 
@@ -116,10 +116,9 @@ Partial Public Class frmBrowser
                 MessageBox.Show("This is a malware site", "FireWeb", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Next
-        ' Document.Domain still belongs to the page being left, so a listed domain on either the
-        ' old page or the new URL cancels the navigation.
+        ' A listed domain in the new URL's host, or anywhere in the new URL, cancels the navigation.
         For Each s As String In My.Settings.MalwareDomain
-            If FireWebBrowser.Document.Domain.Contains(s) Then
+            If e.Url.Host.Contains(s) Then
                 e.Cancel = True
                 MessageBox.Show("This is a malware site", "FireWeb", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
@@ -129,7 +128,7 @@ Partial Public Class frmBrowser
             End If
         Next
         For Each s As String In My.Settings.MalwareURL
-            If FireWebBrowser.Document.Domain.Contains(s) Then
+            If e.Url.Host.Contains(s) Then
                 e.Cancel = True
                 Me.FireWebBrowser.DocumentText = My.Resources.MalwarePageWarning
             End If
@@ -235,16 +234,20 @@ Partial Public Class frmBrowser
 
         Addressbar.Text = FireWebBrowser.Url.ToString()
         ' The browser is resized to the full scroll size so that DrawToBitmap captures the whole
-        ' page, not just the visible part. A zero height or width makes the Bitmap constructor
-        ' throw.
-        Dim Height As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Height()
-        Dim Width As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Width()
-        Me.FireWebBrowser.Size = New Size(Width, Height)
+        ' page, not just the visible part. A document with no body, or a zero height or width,
+        ' has nothing to capture and keeps the last capture.
+        If Me.FireWebBrowser.Document.Body IsNot Nothing AndAlso Me.FireWebBrowser.Document.Body.ScrollRectangle.Width > 0 AndAlso Me.FireWebBrowser.Document.Body.ScrollRectangle.Height > 0 Then
+            Dim Height As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Height()
+            Dim Width As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Width()
+            Me.FireWebBrowser.Size = New Size(Width, Height)
 
-        Dim b As New Bitmap(Width, Height)
-        Me.FireWebBrowser.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+            Dim b As New Bitmap(Width, Height)
+            Me.FireWebBrowser.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
 
-        ImagePage.Image = b
+            ' The capture it replaces is released.
+            If ImagePage.Image IsNot Nothing Then ImagePage.Image.Dispose()
+            ImagePage.Image = b
+        End If
 
         ' CBool accepts only text that converts to a Boolean, such as "True" or "False". Any other
         ' PrivateMode text throws here.
@@ -274,9 +277,8 @@ Partial Public Class frmBrowser
             End If
         End If
 
-        ' This sits outside the private-mode check, so every completed load adds its URL to
-        ' Autocomplete.
-        My.Settings.Autocomplete.Add(FireWebBrowser.Url.ToString)
+        ' Outside private mode each completed load adds its URL to Autocomplete, once.
+        If Not CBool(PrivateMode.Text) AndAlso Not My.Settings.Autocomplete.Contains(FireWebBrowser.Url.ToString) Then My.Settings.Autocomplete.Add(FireWebBrowser.Url.ToString)
     End Sub
 
     Private Sub SearchBar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBar.KeyDown

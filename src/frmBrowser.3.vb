@@ -207,8 +207,9 @@ Partial Public Class frmBrowser
         ' Order matters here: each later block overrides the menu chosen above. A SPAN gets the
         ' text menu with the selected-text actions hidden. A link matching LinkStarting then gets
         ' ContextMenuStrip2. A tag listed in TextTags finally gets the text menu with those
-        ' actions shown, even over a link or a SPAN.
-        If Ele.TagName = ("SPAN") Then
+        ' actions shown, even over a link or a SPAN. Before the pointer has met an element, Ele is
+        ' Nothing and the page menu stays.
+        If Ele IsNot Nothing AndAlso Ele.TagName = ("SPAN") Then
             FireWebBrowser.ContextMenuStrip = ContextMenuStrip5
             SearchGoogleForSelectedTextToolStripMenuItem.Visible = False
             SearchBingForSelectedTextToolStripMenuItem.Visible = False
@@ -230,7 +231,7 @@ Partial Public Class frmBrowser
             End If
         Next
         For Each text_tag As String In My.Settings.TextTags
-            If Ele.TagName = text_tag Then
+            If Ele IsNot Nothing AndAlso Ele.TagName = text_tag Then
                 FireWebBrowser.ContextMenuStrip = ContextMenuStrip5
                 SearchGoogleForSelectedTextToolStripMenuItem.Visible = True
                 SearchBingForSelectedTextToolStripMenuItem.Visible = True

@@ -175,7 +175,7 @@ Partial Public Class frmLightningBrowser
             Next
 
             For Each maldomain As String In My.Settings.MalwareDomain
-                If Me.GeckoWebBrowser1.Document.Domain.Contains(maldomain) Then
+                If e.Uri.Host.Contains(maldomain) Then
                     e.Cancel = True
 
                     MessageBox.Show("This is a malware site", "FireWeb", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -189,7 +189,7 @@ Partial Public Class frmLightningBrowser
             Next
 
             For Each malurl As String In My.Settings.MalwareURL
-                If Me.GeckoWebBrowser1.Document.Domain.Contains(malurl) Then
+                If e.Uri.Host.Contains(malurl) Then
                     e.Cancel = True
                     GeckoWebBrowser1.LoadHtml(My.Resources.MalwarePageWarning)
                 End If

@@ -47,6 +47,9 @@ Public Class ImageEditorTests
                            Clipboard.SetText("no picture")
                            editor.CopyImageToolStripMenuItem.PerformClick()
                            Assert.True(Clipboard.ContainsImage())
+                           ' A capture has no location to copy; the picture stays on the clipboard.
+                           editor.CopyImageLocationToolStripMenuItem.PerformClick()
+                           Assert.True(Clipboard.ContainsImage())
                        Finally
                            If editor IsNot Nothing Then editor.Close()
                            tab.Close()
@@ -83,6 +86,7 @@ Public Class ImageEditorTests
                            Using written As Image = Image.FromFile(saved)
                                Assert.Equal(New Size(30, 20), written.Size)
                            End Using
+                           If item Is editor.IconToolStripMenuItem Then Assert.Equal(New Byte() {0, 0, 1, 0}, File.ReadAllBytes(saved).Take(4))
                        Next
                    Finally
                        editor.Close()

@@ -67,6 +67,7 @@ Public Class TabTests
                        Next
                        window.UltraModeToolStripMenuItem2.PerformClick()
                        Go(Program.Selected(), pages.Root & "private.html")
+                       Assert.DoesNotContain(pages.Root & "private.html", Program.Settings.Autocomplete.Cast(Of String)())
                        window.CloseTabToolStripMenuItem2.PerformClick()
                        ' Reopen takes the list's first entry; reopen until the list is empty.
                        Dim reopened As New List(Of String)
