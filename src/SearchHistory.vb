@@ -22,6 +22,6 @@ Public Class SearchHistory
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)
             End If
         Next
-        brw.FireWebBrowser.Navigate(My.Settings.searchengine & ListBox1.SelectedItem)
+        brw.FireWebBrowser.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(ListBox1.SelectedItem))
     End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class frmBM
             Dim lvt As ListViewItem
             ' The whole file content becomes the URL column, and the file name becomes the Title
             ' column.
-            lvt = ListView1.Items.Add(file.OpenText.ReadToEnd)
+            lvt = ListView1.Items.Add(IO.File.ReadAllText(file.FullName))
             lvt.SubItems.Add(file.Name)
         Next
         ' Normal tabs keep their bookmarks in the BmURL and BmTitle settings.

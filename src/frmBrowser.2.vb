@@ -208,12 +208,12 @@ Partial Public Class frmBrowser
         End If
 
 
-        ' Each pass overwrites Label4, so the text reflects only the last HURL entry. An empty
-        ' HURL leaves the label unchanged. The test asks whether the stored entry contains the
-        ' current URL.
+        ' The first HURL entry found in the current URL decides the label; with none the last
+        ' pass says not visited. An empty HURL leaves the label unchanged.
         For Each s As String In My.Settings.HURL
-            If s.Contains(FireWebBrowser.Url.ToString) Then
+            If FireWebBrowser.Url.ToString.Contains(s) Then
                 Label4.Text = "You have already visited this site."
+                Exit For
 
             Else
                 Label4.Text = "You have not visited this site  before today."
@@ -290,8 +290,8 @@ Partial Public Class frmBrowser
 
                 If My.Settings.searchengine <> "MultiSearch" Then
                     ' The searchengine setting is used as a URL prefix, and the search text is
-                    ' appended as typed.
-                    FireWebBrowser.Navigate(My.Settings.searchengine & SearchBar.Text)
+                    ' appended escaped for the address.
+                    FireWebBrowser.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(SearchBar.Text))
                     My.Settings.SearchHistory.Add(SearchBar.Text)
                 Else
                     MsgBox("FireWeb Multi Search Only works with Lightning Mode.")
@@ -308,7 +308,7 @@ Partial Public Class frmBrowser
 
 
                 If My.Settings.searchengine <> "MultiSearch" Then
-                    FireWebBrowser.Navigate(My.Settings.searchengine & SearchBar.Text)
+                    FireWebBrowser.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(SearchBar.Text))
 
                 Else
                     MsgBox("FireWeb Multi Search Only works with Lightning Mode.")

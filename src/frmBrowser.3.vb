@@ -99,17 +99,16 @@ Partial Public Class frmBrowser
                 Me.Close()
             End If
         End If
-        ' One tab is opened per matching prefix, so a link that matches two entries in
-        ' LinkStarting opens two tabs.
+        ' One tab is opened for the first matching prefix in LinkStarting.
         For Each startsWith As String In My.Settings.LinkStarting
             If e.MouseButtonsPressed = Windows.Forms.MouseButtons.Middle Then
                 If FireWebBrowser.StatusText.StartsWith(startsWith) Then
                     Dim browser As New frmBrowser()
                     Form1.TabControl1.TabPages.Add(browser)
-                    ' The add-tab button moves 200 pixels right for every tab opened here. For
-                    ' example, three tabs move it 600 pixels.
+                    ' The add-tab button moves 200 pixels right for the tab opened here.
                     Form1.Addtab.Location = New Point((Form1.Addtab.Location.X + 200), (Form1.Addtab.Location.Y + 0))
                     browser.FireWebBrowser.Navigate(FireWebBrowser.StatusText)
+                    Exit For
                 End If
             End If
         Next
@@ -165,14 +164,14 @@ Partial Public Class frmBrowser
 
     Private Sub PasteAndGoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteAndGoToolStripMenuItem.Click
         Addressbar.Focus()
-        SendKeys.Send("^v")
+        SendKeys.SendWait("^v")
         FireWebBrowser.Navigate(Addressbar.Text)
     End Sub
 
     Private Sub PasteAndSearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteAndSearchToolStripMenuItem.Click
         Addressbar.Focus()
-        SendKeys.Send("^v")
-        FireWebBrowser.Navigate("http://www.google.com/search?q=" & Addressbar.Text)
+        SendKeys.SendWait("^v")
+        FireWebBrowser.Navigate("http://www.google.com/search?q=" & System.Uri.EscapeDataString(Addressbar.Text))
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
@@ -192,14 +191,14 @@ Partial Public Class frmBrowser
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         SearchBar.Focus()
-        SendKeys.Send("^v")
+        SendKeys.SendWait("^v")
         FireWebBrowser.Navigate(SearchBar.Text)
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         SearchBar.Focus()
-        SendKeys.Send("^v")
-        FireWebBrowser.Navigate("http://www.google.com/search?q=" & SearchBar.Text)
+        SendKeys.SendWait("^v")
+        FireWebBrowser.Navigate("http://www.google.com/search?q=" & System.Uri.EscapeDataString(SearchBar.Text))
     End Sub
 
     Private Sub FireWebBrowser_StatusTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FireWebBrowser.StatusTextChanged
@@ -260,12 +259,12 @@ Partial Public Class frmBrowser
         ' The selection is copied to the system clipboard and then read back, so these actions
         ' replace whatever the user had on the clipboard.
         FireWebBrowser.Document.ExecCommand("Copy", False, "Value")
-        FireWebBrowser.Navigate("http://www.google.com/search?q=" & System.Windows.Forms.Clipboard.GetText)
+        FireWebBrowser.Navigate("http://www.google.com/search?q=" & System.Uri.EscapeDataString(System.Windows.Forms.Clipboard.GetText))
     End Sub
 
     Private Sub SearchBingForSelectedTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBingForSelectedTextToolStripMenuItem.Click
         FireWebBrowser.Document.ExecCommand("Copy", False, "Value")
-        FireWebBrowser.Navigate("http://www.bing.com/search?q=" & System.Windows.Forms.Clipboard.GetText)
+        FireWebBrowser.Navigate("http://www.bing.com/search?q=" & System.Uri.EscapeDataString(System.Windows.Forms.Clipboard.GetText))
     End Sub
 
     Private Sub GoToSelectedTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToSelectedTextToolStripMenuItem.Click
@@ -275,8 +274,8 @@ Partial Public Class frmBrowser
 
     Private Sub TranslateSelectedTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TranslateSelectedTextToolStripMenuItem.Click
         FireWebBrowser.Focus()
-        SendKeys.Send("^c")
-        FireWebBrowser.Navigate("http://translate.google.com/?hl=en&tab=wT#auto|en|" & System.Windows.Forms.Clipboard.GetText)
+        SendKeys.SendWait("^c")
+        FireWebBrowser.Navigate("http://translate.google.com/?hl=en&tab=wT#auto|en|" & System.Uri.EscapeDataString(System.Windows.Forms.Clipboard.GetText))
     End Sub
 
     Private Sub OpenInNewTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenInNewTabToolStripMenuItem.Click
@@ -285,13 +284,12 @@ Partial Public Class frmBrowser
         Dim LinkHref As String = link.GetAttribute("href")
         Dim browser As New frmBrowser()
         Form1.TabControl1.TabPages.Add(browser)
-        ' An href starting with "/" is joined to Document.Domain, which has no scheme. For
-        ' example, domain "example.com" and "/a" give "example.com/a". The domain is also kept in
-        ' My.Settings.Dom.
+        ' An href starting with "/" is resolved against the page's address, scheme and port
+        ' included. The domain is also kept in My.Settings.Dom.
         If LinkHref.StartsWith("/") Then
             My.Settings.Dom = FireWebBrowser.Document.Domain
             Form1.Addtab.Location = New Point((Form1.Addtab.Location.X + 200), (Form1.Addtab.Location.Y + 0))
-            browser.FireWebBrowser.Navigate(My.Settings.Dom & LinkHref)
+            browser.FireWebBrowser.Navigate(New System.Uri(FireWebBrowser.Url, LinkHref).ToString)
         Else
             Form1.Addtab.Location = New Point((Form1.Addtab.Location.X + 200), (Form1.Addtab.Location.Y + 0))
             browser.FireWebBrowser.Navigate(LinkHref)
@@ -349,8 +347,11 @@ Partial Public Class frmBrowser
                     Exit Sub
                 End If
                 LoadWebImageToPictureBox(CopyImage, Ele.GetAttribute("src"))
-                ' The image is always encoded as GIF, whatever extension is chosen in the dialog.
-                CopyImage.Image.Save(SaveImage.FileName, System.Drawing.Imaging.ImageFormat.Gif)
+                ' The image is encoded as PNG or JPEG when the chosen name says so, else as GIF.
+                Dim format As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Gif
+                If SaveImage.FileName.ToLower.EndsWith(".png") Then format = System.Drawing.Imaging.ImageFormat.Png
+                If SaveImage.FileName.ToLower.EndsWith(".jpg") Or SaveImage.FileName.ToLower.EndsWith(".jpeg") Then format = System.Drawing.Imaging.ImageFormat.Jpeg
+                CopyImage.Image.Save(SaveImage.FileName, format)
             End If
         Catch ex As Exception
             MsgBox("Unable to Save Image")
@@ -366,7 +367,7 @@ Partial Public Class frmBrowser
 
         If LinkHref.StartsWith("/") Then
             My.Settings.Dom = FireWebBrowser.Document.Domain
-            System.Windows.Forms.Clipboard.SetText(My.Settings.Dom & LinkHref)
+            System.Windows.Forms.Clipboard.SetText(New System.Uri(FireWebBrowser.Url, LinkHref).ToString)
         Else
             System.Windows.Forms.Clipboard.SetText(LinkHref)
         End If
@@ -375,8 +376,8 @@ Partial Public Class frmBrowser
     Private Sub PropertiesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropertiesToolStripMenuItem1.Click
         Dim link As HtmlElement = FireWebBrowser.Document.ActiveElement
         Dim LinkHref As String = link.GetAttribute("href")
-        ' System.Uri throws for an href that is empty or not absolute, such as "/page".
-        Dim lnkUri As New System.Uri(LinkHref)
+        ' An empty or relative href, such as "/page", is resolved against the page's address.
+        Dim lnkUri As New System.Uri(FireWebBrowser.Url, LinkHref)
         Properties.Show()
         Properties.Label5.Text = lnkUri.ToString
         Properties.Label6.Text = lnkUri.ToString
@@ -417,9 +418,8 @@ Partial Public Class frmBrowser
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' The editor holds the whole DocumentText, but only the body's inner HTML is replaced with
-        ' it.
-        FireWebBrowser.Document.Body.InnerHtml = RichTextBox1.Text
+        ' The editor holds the whole DocumentText, which replaces the document.
+        FireWebBrowser.Document.Write(RichTextBox1.Text)
         Panel2.Visible = False
         Panel2.SendToBack()
     End Sub
@@ -438,15 +438,16 @@ Partial Public Class frmBrowser
     Private Sub Panel2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseDown
         drag = True
         ' x and y are the press point inside the panel. Moving keeps that offset under the cursor.
-        ' For example, a press at (10,5) with the cursor at (300,200) gives Left 290 and Top 195.
+        ' For example, a press at (10,5) with the cursor at (300,200) in the form gives Left 290
+        ' and Top 195.
         x = e.X
         y = e.Y
     End Sub
 
     Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove
         If drag Then
-            Panel2.Left = System.Windows.Forms.Control.MousePosition.X - x
-            Panel2.Top = System.Windows.Forms.Control.MousePosition.Y - y
+            Panel2.Left = Panel2.Parent.PointToClient(System.Windows.Forms.Control.MousePosition).X - x
+            Panel2.Top = Panel2.Parent.PointToClient(System.Windows.Forms.Control.MousePosition).Y - y
         End If
     End Sub
 
@@ -620,7 +621,7 @@ Partial Public Class frmBrowser
         Dim browser As New frmBrowser()
         Form1.TabControl1.TabPages.Add(browser)
         Form1.Addtab.Location = New Point((Form1.Addtab.Location.X + 200), (Form1.Addtab.Location.Y + 0))
-        browser.FireWebBrowser.Navigate("http://translate.google.com/translate?sl=auto&tl=en&u=" & FireWebBrowser.Url.ToString)
+        browser.FireWebBrowser.Navigate("http://translate.google.com/translate?sl=auto&tl=en&u=" & System.Uri.EscapeDataString(FireWebBrowser.Url.ToString))
     End Sub
 
     Private Sub Bar_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Addressbar.DragEnter, SearchBar.DragEnter
@@ -643,11 +644,11 @@ Partial Public Class frmBrowser
 
     Private Sub SearchBar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBar.TextChanged
         If My.Settings.FasterSearch = True Then
-            FireWebBrowser.Navigate(My.Settings.searchengine & SearchBar.Text)
+            FireWebBrowser.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(SearchBar.Text))
         End If
     End Sub
 
     Private Sub SearchBar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBar.SelectedIndexChanged
-        FireWebBrowser.Navigate(My.Settings.searchengine & SearchBar.Text)
+        FireWebBrowser.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(SearchBar.Text))
     End Sub
 End Class

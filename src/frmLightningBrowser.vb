@@ -319,7 +319,7 @@ Partial Public Class frmLightningBrowser
 
     Private Sub SearchBar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBar.TextChanged
         If My.Settings.FasterSearch = True Then
-            Me.GeckoWebBrowser1.Navigate(My.Settings.searchengine & Me.SearchBar.Text)
+            Me.GeckoWebBrowser1.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(Me.SearchBar.Text))
 
         End If
     End Sub
@@ -483,6 +483,7 @@ Partial Public Class frmLightningBrowser
 
         Dim form As New frmDetectRSS
         form.Show()
+        form.Label1.Text = "No feeds detected from this site."
 
         'Detect Webfeed
         For Each element As Gecko.GeckoHtmlElement In CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementsByTagName("link")
@@ -552,7 +553,7 @@ Partial Public Class frmLightningBrowser
         Form1.Addtab.Location = New System.Drawing.Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)
 
 
-        newBrowser.GeckoWebBrowser1.Navigate("http://translate.google.com/translate?sl=ta&tl=en&js=n&prev=_t&hl=en&ie=UTF-8&eotf=1&u=" & Me.GeckoWebBrowser1.Url.ToString)
+        newBrowser.GeckoWebBrowser1.Navigate("http://translate.google.com/translate?sl=auto&tl=en&js=n&prev=_t&hl=en&ie=UTF-8&eotf=1&u=" & System.Uri.EscapeDataString(Me.GeckoWebBrowser1.Url.ToString))
 
 
     End Sub
@@ -605,7 +606,7 @@ Partial Public Class frmLightningBrowser
 
     Private Sub SearchBar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBar.KeyDown
         If e.KeyCode = Keys.Enter Then
-            GeckoWebBrowser1.Navigate(My.Settings.searchengine & SearchBar.Text)
+            GeckoWebBrowser1.Navigate(My.Settings.searchengine & System.Uri.EscapeDataString(SearchBar.Text))
             If PrivateMode.Text = "False" Then My.Settings.SearchHistory.Add(SearchBar.Text)
         End If
     End Sub

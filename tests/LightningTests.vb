@@ -163,7 +163,7 @@ Public Class LightningTests
                        Dim tab = OpenLightning(pages.Root & "j8site.html")
                        ' The services are on the internet: the Blocklist stops them, and shows that their exact address was asked.
                        Dim report As String = "http://www.avgthreatlabs.com/sitereports/domain/127.0.0.1"
-                       Dim translate As String = "http://translate.google.com/translate?sl=ta&tl=en&js=n&prev=_t&hl=en&ie=UTF-8&eotf=1&u=" & pages.Root & "j8site.html"
+                       Dim translate As String = New Uri("http://translate.google.com/translate?sl=auto&tl=en&js=n&prev=_t&hl=en&ie=UTF-8&eotf=1&u=" & Uri.EscapeDataString(pages.Root & "j8site.html")).ToString()
                        Program.Settings.Blocklist.AddRange({report, translate})
                        Try
                            For Each button In {tab.Button18, tab.Button20}

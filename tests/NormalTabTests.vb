@@ -159,7 +159,7 @@ Public Class NormalTabTests
                            tab.CreateShortcutToolStripMenuItem.PerformClick()
                            Assert.Contains("URL=" & pages.Root & "j12.html", File.ReadAllText(Path.Combine(desktop, "J12 Page.url")))
                            tab.TranslateToEnglishToolStripMenuItem.PerformClick()
-                           Assert.Contains("http://translate.google.com/translate?sl=auto&tl=en&u=" & pages.Root & "j12.html", away.Asked)
+                           Assert.Contains("http://translate.google.com/translate?sl=auto&tl=en&u=" & Uri.EscapeDataString(pages.Root & "j12.html"), away.Asked)
                        Finally
                            Program.Forms.ViewSource.Close()
                            Program.Forms.Properties.Close()
