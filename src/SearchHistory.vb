@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class SearchHistory
     Private Sub SearchHistory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The search bar stores each search twice, so each text is listed once.
+        ' A text searched more than once is listed once.
         ListBox1.Items.AddRange(My.Settings.SearchHistory.Cast(Of String)().Distinct().ToArray())
     End Sub
 

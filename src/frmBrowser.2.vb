@@ -298,9 +298,8 @@ Partial Public Class frmBrowser
 
 
                 End If
-                ' In this branch a normal engine search has already been added at the earlier
-                ' line, so it is stored twice. A MultiSearch attempt is stored once.
-                My.Settings.SearchHistory.Add(SearchBar.Text)
+                ' A normal engine search was stored above; a MultiSearch attempt is stored here.
+                If My.Settings.searchengine = "MultiSearch" Then My.Settings.SearchHistory.Add(SearchBar.Text)
 
             End If
         Else
