@@ -483,7 +483,6 @@ Partial Public Class frmLightningBrowser
 
         Dim form As New frmDetectRSS
         form.Show()
-        form.Label1.Text = "No feeds detected from this site."
 
         'Detect Webfeed
         For Each element As Gecko.GeckoHtmlElement In CType(Me.GeckoWebBrowser1.Document, Gecko.GeckoDomDocument).GetElementsByTagName("link")
