@@ -149,8 +149,10 @@ Partial Public Class Form1
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' End stops the process at once without raising FormClosing, so closing the last tab never
-        ' prompts and never rebuilds LastSession.
+        ' prompts and never rebuilds LastSession. It also skips the save on exit, so the settings
+        ' are saved first.
         If tabControl1.TabPages.Count = 0 Then
+            My.Settings.Save()
             End
         End If
 
@@ -227,6 +229,8 @@ Partial Public Class Form1
     ''' saves the session.
     ''' </summary>
     Private Sub ExitToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        ' End skips the save on exit, so the settings are saved first.
+        My.Settings.Save()
         End
     End Sub
 

@@ -54,12 +54,16 @@ Namespace My
 
         End Sub
 
-        Private Sub MyApplication_Shutdown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shutdown
+    End Class
+
+    Partial Friend NotInheritable Class MySettings
+
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
 
             ' Mono saves a setting only once it has been set, so a list that was only added to
-            ' would be lost: each setting is set to its own value before the save on exit.
-            For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
-                My.Settings(setting.Name) = My.Settings(setting.Name)
+            ' would be lost: each setting is set to its own value before every save.
+            For Each setting As System.Configuration.SettingsProperty In Me.Properties
+                Me(setting.Name) = Me(setting.Name)
             Next
 
         End Sub
