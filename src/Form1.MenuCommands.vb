@@ -7,15 +7,15 @@ Partial Public Class Form1
         ' including when no tab is selected. Controls.Item(0) is expected to be the tab's browser
         ' control.
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             ' SendKeys goes to the focused control, so the page must take focus first for Ctrl+A
             ' to select within it.
             TabControl1.SelectedForm.Controls.Item(0).Focus()
             SendKeys.Send("^a")
         End If
-        If TypeOf ChckFrm Is frmLightningBrowser Then
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).SelectAll()
             Exit Sub
         End If
@@ -23,14 +23,14 @@ Partial Public Class Form1
 
     Private Sub FindOnThisPageToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindOnThisPageToolStripMenuItem1.Click
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             ' Focus must come first so that Ctrl+F reaches the page control.
             TabControl1.SelectedForm.Controls.Item(0).Focus()
             SendKeys.Send("^f")
         End If
-        If TypeOf ChckFrm Is frmLightningBrowser Then
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.showfindbar()
             Exit Sub
         End If
@@ -53,7 +53,7 @@ Partial Public Class Form1
             ' Only the selected tab's panel and tool strip are hidden. This handler does not
             ' change other tabs.
             TabControl1.SelectedForm.Panelvisible(False)
-            TabControl1.SelectedForm.ToolStipvisible(False)
+            TabControl1.SelectedForm.ToolStripVisible(False)
             TabControl1.pnlvisible(False)
             WindowState = FormWindowState.Maximized
             Dim msgpop As New MessagePoper
@@ -71,7 +71,7 @@ Partial Public Class Form1
             TabControl1.TabMinimumWidth = 200 'This is the Min size the tab will be .. the tab bar will get a scroll through if you have too many tabs for the screen
             TabControl1.Height = 28
             TabControl1.SelectedForm.Panelvisible(True)
-            TabControl1.SelectedForm.ToolStipvisible(True)
+            TabControl1.SelectedForm.ToolStripVisible(True)
             TabControl1.pnlvisible(True)
             WindowState = FormWindowState.Normal
             Dim msgpop As New MessagePoper
@@ -100,35 +100,35 @@ Partial Public Class Form1
     Private Sub PropertiesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropertiesToolStripMenuItem1.Click
         ' A failing line leaves its label unchanged, and the remaining lines still run.
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             Properties.Show()
             Properties.Label5.Text = TabControl1.SelectedForm.Controls.Item(0).Url.ToString
             Properties.Label6.Text = TabControl1.SelectedForm.Controls.Item(0).DocumentTitle
             Properties.Label7.Text = TabControl1.SelectedForm.Controls.Item(0).EncryptionLevel.ToString
             Properties.Label8.Text = TabControl1.SelectedForm.Controls.Item(0).DocumentType
         End If
-        If TypeOf ChckFrm Is frmLightningBrowser Then
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).ShowPageProperties()
         End If
     End Sub
 
     Private Sub LightningModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LightningModeToolStripMenuItem.Click
-        Dim frmBr As New frmLightningBrowser
+        Dim tab As New frmLightningBrowser
         ' Each entry in the tabcount setting is a tab count at which the add-tab button moves one
         ' tab width (200 px) to the right. The count is read before the new tab is added. With an
         ' entry "3" and three tabs open, the button moves 200 px before the fourth tab appears.
         ' Entries are compared as numbers, so a non-numeric entry raises an error that this
         ' handler does not catch.
-        For Each tabcount As String In My.Settings.tabcount
-            If TabControl1.TabPages.Count <> tabcount Then
+        For Each entry As String In My.Settings.tabcount
+            If TabControl1.TabPages.Count <> entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(frmBr)
+        TabControl1.TabPages.Add(tab)
     End Sub
 
     Private Sub UltraModeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraModeToolStripMenuItem1.Click
@@ -158,10 +158,10 @@ Partial Public Class Form1
 
     Private Sub HomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeToolStripMenuItem.Click
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
         ' Navigate is resolved at runtime by name, so the same call serves both browser kinds.
-        If TypeOf ChckFrm Is frmBrowser Then
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Navigate(My.Settings.Homepage)
             Exit Sub
         End If
@@ -169,32 +169,32 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SpeedDialToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedDialToolStripMenuItem1.Click
-        Dim frmBr As New frmBrowser
-        For Each tabcount As String In My.Settings.tabcount
-            If TabControl1.TabPages.Count <> tabcount Then
+        Dim tab As New frmBrowser
+        For Each entry As String In My.Settings.tabcount
+            If TabControl1.TabPages.Count <> entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(frmBr)
+        TabControl1.TabPages.Add(tab)
         ' Navigation starts only after the tab is added to the control. The speed dial page is a
         ' local file under the application folder.
-        frmBr.FireWebBrowser.Navigate(Application.StartupPath & "\User Data\Speed Dial\Speed Dial.htm")
+        tab.FireWebBrowser.Navigate(Application.StartupPath & "\User Data\Speed Dial\Speed Dial.htm")
     End Sub
 
     Private Sub SourceToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SourceToolStripMenuItem1.Click
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             ' The window is shown before its text is filled. If reading DocumentText fails, the
             ' window stays open with its previous text.
             ViewSource.Show()
             ViewSource.RichTextBox1.Text = TabControl1.SelectedForm.Controls.Item(0).DocumentText
             Exit Sub
         End If
-        If TypeOf ChckFrm Is frmLightningBrowser Then
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).ViewSource()
             Exit Sub
         End If
@@ -222,9 +222,9 @@ Partial Public Class Form1
 
     Private Sub StopToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem1.Click
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Stop()
             Exit Sub
         End If
@@ -233,10 +233,10 @@ Partial Public Class Form1
 
     Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
         ' The WinForms browser reloads with Refresh and the Gecko browser with Reload.
-        If TypeOf ChckFrm Is frmBrowser Then
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Refresh()
             Exit Sub
         End If
@@ -317,12 +317,12 @@ Partial Public Class Form1
 
     Private Sub MultiSearchBarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             MsgBox("FireWeb Multi Search only works with Lightning Mode.")
         End If
-        If TypeOf ChckFrm Is frmLightningBrowser Then
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.showmultisearchbar()
             Exit Sub
         End If
@@ -338,26 +338,26 @@ Partial Public Class Form1
         ' Error suppression begins on this line, so a failure while creating or showing the
         ' download manager is not skipped.
         On Error Resume Next
-        Dim ChckFrm As Form
-        ChckFrm = TabControl1.SelectedForm
-        If TypeOf ChckFrm Is frmBrowser Then
+        Dim selectedForm As Form
+        selectedForm = TabControl1.SelectedForm
+        If TypeOf selectedForm Is frmBrowser Then
             ' For both browser kinds, image sources go to ListBox1 and link targets go to
             ' ListBox2.
-            Dim elemcollection As HtmlElementCollection = TabControl1.SelectedForm.Controls.Item(0).Document.GetElementsByTagName("IMG")
-            Dim elemcollection1 As HtmlElementCollection = TabControl1.SelectedForm.Controls.Item(0).Document.GetElementsByTagName("A")
-            For Each elem As HtmlElement In elemcollection
+            Dim images As HtmlElementCollection = TabControl1.SelectedForm.Controls.Item(0).Document.GetElementsByTagName("IMG")
+            Dim links As HtmlElementCollection = TabControl1.SelectedForm.Controls.Item(0).Document.GetElementsByTagName("A")
+            For Each elem As HtmlElement In images
                 DM.ListBox1.Items.Add(elem.GetAttribute("src"))
             Next
-            For Each elem As HtmlElement In elemcollection1
+            For Each elem As HtmlElement In links
                 DM.ListBox2.Items.Add(elem.GetAttribute("href"))
             Next
         End If
-        If TypeOf ChckFrm Is frmLightningBrowser Then
+        If TypeOf selectedForm Is frmLightningBrowser Then
             For Each link As GeckoHtmlElement In TabControl1.SelectedForm.Controls.Item(0).Document.Links
                 DM.ListBox2.Items.Add(link.GetAttribute("href"))
             Next
-            For Each link As GeckoHtmlElement In TabControl1.SelectedForm.Controls.Item(0).Document.Images
-                DM.ListBox1.Items.Add(link.GetAttribute("src"))
+            For Each image As GeckoHtmlElement In TabControl1.SelectedForm.Controls.Item(0).Document.Images
+                DM.ListBox1.Items.Add(image.GetAttribute("src"))
             Next
         End If
     End Sub
@@ -395,18 +395,18 @@ Partial Public Class Form1
         Dim index As Integer = 0
         ' The shortcut still reaches this item when no tab has been closed.
         If ListBox1.Items.Count = 0 Then Exit Sub
-        Dim frmBr As New frmLightningBrowser
-        For Each tabcount As String In My.Settings.tabcount
-            If TabControl1.TabPages.Count <> tabcount Then
+        Dim tab As New frmLightningBrowser
+        For Each entry As String In My.Settings.tabcount
+            If TabControl1.TabPages.Count <> entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(frmBr)
+        TabControl1.TabPages.Add(tab)
         ' This always takes the first entry of ListBox1.
         My.Settings.ReOpenTab = ListBox1.Items(index).ToString
-        frmBr.GeckoWebBrowser1.Navigate(My.Settings.ReOpenTab)
+        tab.GeckoWebBrowser1.Navigate(My.Settings.ReOpenTab)
         ' Selecting index 0 and then removing the selected item drops exactly the entry just
         ' reopened, even when the same URL appears again later in the list.
         ListBox1.SetSelected(index, True)

@@ -26,35 +26,35 @@ Partial Public Class Form1
     ''' Opens a new frmBrowser tab in private mode.
     ''' </summary>
     Private Sub UltraModeToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraModeToolStripMenuItem2.Click
-        Dim count As New frmBrowser
+        Dim tab As New frmBrowser
         ' Addtab moves 200 px right once for each tabcount entry equal to the page count. The
         ' count is read before the new page is added.
-        For Each cnt In My.Settings.tabcount
-            If Not TabControl1.TabPages.Count = cnt Then
+        For Each entry In My.Settings.tabcount
+            If Not TabControl1.TabPages.Count = entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(count)
+        TabControl1.TabPages.Add(tab)
         ' Private mode is set after the page joins TabControl1, as the string "True" in the
         ' PrivateMode control.
-        count.PrivateMode.Text = "True"
+        tab.PrivateMode.Text = "True"
     End Sub
     ''' <summary>
     ''' Same as the private frmBrowser tab above, but with a Gecko-based frmLightningBrowser page.
     ''' </summary>
     Private Sub LightningModeToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LightningModeToolStripMenuItem2.Click
-        Dim count As New frmLightningBrowser
-        For Each cnt In My.Settings.tabcount
-            If Not TabControl1.TabPages.Count = cnt Then
+        Dim tab As New frmLightningBrowser
+        For Each entry In My.Settings.tabcount
+            If Not TabControl1.TabPages.Count = entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(count)
-        count.PrivateMode.Text = "True"
+        TabControl1.TabPages.Add(tab)
+        tab.PrivateMode.Text = "True"
     End Sub
     Private Sub FireWebSecureSettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FireWebSecureSettingsToolStripMenuItem.Click
         ' The login form opens only when EnableFireWebSecure is set; otherwise a message is shown
@@ -173,36 +173,36 @@ Partial Public Class Form1
     End Sub
 
     Private Sub FireWebTorrentDownloaderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FireWebTorrentDownloaderToolStripMenuItem.Click
-        Dim feui As New FireWebTorrentDownloader
-        feui.Show()
+        Dim torrentDownloader As New FireWebTorrentDownloader
+        torrentDownloader.Show()
     End Sub
 
     ''' <summary>
     ''' Store and homepage links always open in a new Gecko tab, whatever the startup setting.
     ''' </summary>
     Private Sub GetMoreAddonsForFireWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMoreAddonsForFireWebToolStripMenuItem.Click
-        Dim m As New frmLightningBrowser
-        For Each cnt In My.Settings.tabcount
-            If Not TabControl1.TabPages.Count = cnt Then
+        Dim tab As New frmLightningBrowser
+        For Each entry In My.Settings.tabcount
+            If Not TabControl1.TabPages.Count = entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(m)
-        m.GeckoWebBrowser1.Navigate("https://browser-site.example/addons-store")
+        TabControl1.TabPages.Add(tab)
+        tab.GeckoWebBrowser1.Navigate("https://browser-site.example/addons-store")
     End Sub
     Private Sub ElreVexHomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElreVexHomepageToolStripMenuItem.Click
-        Dim m As New frmLightningBrowser
-        For Each cnt In My.Settings.tabcount
-            If Not TabControl1.TabPages.Count = cnt Then
+        Dim tab As New frmLightningBrowser
+        For Each entry In My.Settings.tabcount
+            If Not TabControl1.TabPages.Count = entry Then
                 Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
                 Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
-        TabControl1.TabPages.Add(m)
-        m.GeckoWebBrowser1.Navigate("https://browser-site.example/")
+        TabControl1.TabPages.Add(tab)
+        tab.GeckoWebBrowser1.Navigate("https://browser-site.example/")
     End Sub
 
 End Class

@@ -4,22 +4,22 @@ Partial Public Class Form1
 
     Private Sub Form1_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
 
-        Dim FileName As [String]
+        Dim FileName As String
         ' Each dropped path opens in its own new frmBrowser tab, whatever the engine setting is.
         For Each FileName In e.Data.GetData(DataFormats.FileDrop, True)
 
             Dim tab As New frmBrowser
 
-            tabControl1.TabPages.Add(tab)
+            TabControl1.TabPages.Add(tab)
 
             ' The tab was added above, so the count includes it. Addtab moves 200 pixels right
             ' once for each tabcount entry equal to that count; other entries leave it in place.
-            For Each items In My.Settings.tabcount
-                If (TabControl1.TabPages.Count <> items) Then
+            For Each entry In My.Settings.tabcount
+                If (TabControl1.TabPages.Count <> entry) Then
 
-                    addtab.Location = New Point(addtab.Location.X + 0, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
                 Else
-                    addtab.Location = New Point(addtab.Location.X + 200, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
                 End If
             Next
 
@@ -44,7 +44,7 @@ Partial Public Class Form1
 
     Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Any count other than one prompts, zero tabs included.
-        If tabControl1.TabPages.Count <> 1 Then
+        If TabControl1.TabPages.Count <> 1 Then
 
 
             If MessageBox.Show("FireWeb have multiple tabs opened.Are you sure want to close Fireweb", "FireWeb", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
@@ -60,11 +60,10 @@ Partial Public Class Form1
         My.Settings.LastSession.Clear()
 
         ' GetFiles throws if this folder does not exist.
-        Dim Downloads As New DirectoryInfo(Application.StartupPath & "\User Data\History\")
-        For Each files As FileInfo In Downloads.GetFiles()
-            Dim Website As String() = Split(File.ReadAllText(files.FullName), "URL=")
-            Dim Web As String = Website(UBound(Website)).ToString
-            My.Settings.LastSession.Add(Web)
+        Dim historyFolder As New DirectoryInfo(Application.StartupPath & "\User Data\History\")
+        For Each historyFile As FileInfo In historyFolder.GetFiles()
+            Dim parts As String() = Split(File.ReadAllText(historyFile.FullName), "URL=")
+            My.Settings.LastSession.Add(parts(UBound(parts)))
         Next
     End Sub
 
@@ -83,9 +82,9 @@ Partial Public Class Form1
         Show()
         Show()
         If Not My.Settings.OpenLightningStartup Then
-            Dim tabs As New frmBrowser
+            Dim tab As New frmBrowser
 
-            TabControl1.TabPages.Add(tabs)
+            TabControl1.TabPages.Add(tab)
 
             Dim CmdLines As String
             CmdLines = Command()
@@ -94,28 +93,28 @@ Partial Public Class Form1
                 ' Quotes are a problem when opening documents from the
                 ' Explorer.  Double quotes are generally at the beginning and
                 ' end of the command line.  They are removed.
-                CmdLines = Replace(CmdLines, Chr(34), "")
-                tabs.Addressbar.Text = CmdLines
+                CmdLines = Replace(CmdLines, ControlChars.Quote, "")
+                tab.Addressbar.Text = CmdLines
                 ' The custom User-Agent header is sent with this one startup request only.
-                tabs.FireWebBrowser.Navigate(tabs.Addressbar.Text, Nothing, Nothing, "User-Agent:Mozilla/5.0(Windows)Lightning Engine/1.0(KHTML/like Gecko)FireWeb/1.0 Chrome/20.0.1132.47")
+                tab.FireWebBrowser.Navigate(tab.Addressbar.Text, Nothing, Nothing, "User-Agent:Mozilla/5.0(Windows)Lightning Engine/1.0(KHTML/like Gecko)FireWeb/1.0 Chrome/20.0.1132.47")
 
             End If
         Else
-            Dim tabs As New frmBrowser
+            Dim tab As New frmBrowser
 
-            TabControl1.TabPages.Add(tabs)
+            TabControl1.TabPages.Add(tab)
 
             ' This shift is computed while only the frmBrowser tab is in the control.
-            For Each items In My.Settings.tabcount
-                If (TabControl1.TabPages.Count <> items) Then
+            For Each entry In My.Settings.tabcount
+                If (TabControl1.TabPages.Count <> entry) Then
 
-                    addtab.Location = New Point(addtab.Location.X + 0, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
                 Else
-                    addtab.Location = New Point(addtab.Location.X + 200, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
                 End If
             Next
-            Dim Updownloads As New frmLightningBrowser
-            TabControl1.TabPages.Add(Updownloads)
+            Dim lightningTab As New frmLightningBrowser
+            TabControl1.TabPages.Add(lightningTab)
 
             Dim CmdLines As String
             CmdLines = Command()
@@ -124,13 +123,13 @@ Partial Public Class Form1
                 ' Quotes are a problem when opening documents from the
                 ' Explorer.  Double quotes are generally at the beginning and
                 ' end of the command line.  They are removed.
-                CmdLines = Replace(CmdLines, Chr(34), "")
-                Updownloads.Addressbar.Text = CmdLines
-                Updownloads.GeckoWebBrowser1.Navigate(Updownloads.Addressbar.Text)
+                CmdLines = Replace(CmdLines, ControlChars.Quote, "")
+                lightningTab.Addressbar.Text = CmdLines
+                lightningTab.GeckoWebBrowser1.Navigate(lightningTab.Addressbar.Text)
 
             End If
             ' Closes the frmBrowser tab added first, leaving the Gecko tab opened after it.
-            tabs.Close()
+            tab.Close()
 
         End If
     End Sub
@@ -142,7 +141,6 @@ Partial Public Class Form1
         Me.Refresh()
         Me.Update()
         Me.Show()
-        Dim key As String = "10000"
 
         Me.Show()
     End Function
@@ -151,7 +149,7 @@ Partial Public Class Form1
         ' End stops the process at once without raising FormClosing, so closing the last tab never
         ' prompts and never rebuilds LastSession. It also skips the save on exit, so the settings
         ' are saved first.
-        If tabControl1.TabPages.Count = 0 Then
+        If TabControl1.TabPages.Count = 0 Then
             My.Settings.Save()
             End
         End If
@@ -162,14 +160,12 @@ Partial Public Class Form1
         On Error Resume Next
         ' The title follows the selected tab's form text for both engines; any other form type
         ' leaves the title as it was.
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
-            Me.Text = form2.Text & " - " & Application.ProductName
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
+            Me.Text = selectedForm.Text & " - " & Application.ProductName
         End If
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
-            Me.Text = form2.Text & " - " & Application.ProductName
+        If TypeOf selectedForm Is frmLightningBrowser Then
+            Me.Text = selectedForm.Text & " - " & Application.ProductName
         End If
     End Sub
 
@@ -182,12 +178,12 @@ Partial Public Class Form1
             Dim tab As New frmBrowser
             ' Here the comparison runs before the tab is added. With an entry of 3 and two tabs
             ' open, this path leaves Addtab where it is, while drag-drop would move it.
-            For Each items In My.Settings.tabcount
-                If (TabControl1.TabPages.Count <> items) Then
+            For Each entry In My.Settings.tabcount
+                If (TabControl1.TabPages.Count <> entry) Then
 
-                    addtab.Location = New Point(addtab.Location.X + 0, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
                 Else
-                    addtab.Location = New Point(addtab.Location.X + 200, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
                 End If
             Next
             TabControl1.TabPages.Add(tab)
@@ -195,12 +191,12 @@ Partial Public Class Form1
 
         Else
             Dim tab As New frmLightningBrowser
-            For Each items In My.Settings.tabcount
-                If (TabControl1.TabPages.Count <> items) Then
+            For Each entry In My.Settings.tabcount
+                If (TabControl1.TabPages.Count <> entry) Then
 
-                    addtab.Location = New Point(addtab.Location.X + 0, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
                 Else
-                    addtab.Location = New Point(addtab.Location.X + 200, addtab.Location.Y + 0)
+                    Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
                 End If
             Next
             TabControl1.TabPages.Add(tab)
@@ -236,12 +232,12 @@ Partial Public Class Form1
 
     Private Sub UltraModeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UltraModeToolStripMenuItem.Click
         Dim tab As New frmBrowser
-        For Each items In My.Settings.tabcount
-            If (TabControl1.TabPages.Count <> items) Then
+        For Each entry In My.Settings.tabcount
+            If (TabControl1.TabPages.Count <> entry) Then
 
-                addtab.Location = New Point(addtab.Location.X + 0, addtab.Location.Y + 0)
+                Addtab.Location = New Point(Addtab.Location.X + 0, Addtab.Location.Y + 0)
             Else
-                addtab.Location = New Point(addtab.Location.X + 200, addtab.Location.Y + 0)
+                Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
             End If
         Next
         TabControl1.TabPages.Add(tab)
@@ -261,28 +257,24 @@ Partial Public Class Form1
         ' With Resume Next, a failing late-bound call is skipped and the command simply does
         ' nothing.
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             ' Every command reaches the engine through Controls.Item(0) late-bound, so each tab
             ' form must keep its browser control as its first child.
             TabControl1.SelectedForm.Controls.Item(0).ShowPrintDialog
         End If
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Navigate("javascript: window.print()")
         End If
 
     End Sub
     Private Sub PrintPreviewToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles PrintPreviewToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).ShowPrintPreviewDialog
         End If
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             ' The preview opens in a separate GeckoForms window rather than inside the tab.
             Dim PrintPreview As New GeckoForms
             PrintPreview.Show()
@@ -293,14 +285,12 @@ Partial Public Class Form1
 
     Private Sub PageSetupToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles PageSetupToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).ShowPageSetupDialog
         End If
         On Error Resume Next
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             Dim PageSetUp As New GeckoForms
             PageSetUp.Show()
             PageSetUp.GeckoForm.Navigate("chrome://global/content/printPageSetup.xul")
@@ -317,7 +307,7 @@ Partial Public Class Form1
         TabControl1.TabPages.Add(tab)
 
         ' Unlike the other paths, Addtab always moves 200 pixels here, whatever tabcount holds.
-        addtab.Location = New Point(addtab.Location.X + 200, addtab.Location.Y + 0)
+        Addtab.Location = New Point(Addtab.Location.X + 200, Addtab.Location.Y + 0)
 
         tab.FireWebBrowser.Navigate(My.Settings.DuplicateTab)
     End Sub
@@ -337,9 +327,8 @@ Partial Public Class Form1
 
     Private Sub OpenToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Focus
             ' SendKeys goes to whichever window is active, so the browser control must take focus
             ' first for its own Ctrl+O handling to act.
@@ -347,8 +336,7 @@ Partial Public Class Form1
         End If
 
 
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
 
             'create a dialog box
             Dim od As New OpenFileDialog
@@ -369,14 +357,12 @@ Partial Public Class Form1
 
     Private Sub SaveToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).ShowSaveAsDialog
         End If
 
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             'creat a dialog box
             Dim sd As New SaveFileDialog
 
@@ -395,15 +381,13 @@ Partial Public Class Form1
 
     Private Sub CutToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CutToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
 
             TabControl1.SelectedForm.Controls.Item(0).Focus
             SendKeys.Send("^x")
         End If
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             ' Gecko tabs use the browser's own editing methods; frmBrowser tabs get the keystroke
             ' instead.
             TabControl1.SelectedForm.Controls.Item(0).CutSelection
@@ -413,28 +397,24 @@ Partial Public Class Form1
 
     Private Sub CopyToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Focus
             SendKeys.Send("^c")
         End If
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).CopySelection
         End If
     End Sub
 
     Private Sub PasteToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
         On Error Resume Next
-        Dim form2 As Form = DirectCast(tabControl1.SelectedForm, Form)
-        If TypeOf form2 Is frmBrowser Then
-            Dim ultramodebrow As frmBrowser = DirectCast(form2, frmBrowser)
+        Dim selectedForm As Form = DirectCast(TabControl1.SelectedForm, Form)
+        If TypeOf selectedForm Is frmBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Focus
             SendKeys.Send("^v")
         End If
-        If TypeOf form2 Is frmLightningBrowser Then
-            Dim updownloadsbrowser As frmLightningBrowser = DirectCast(form2, frmLightningBrowser)
+        If TypeOf selectedForm Is frmLightningBrowser Then
             TabControl1.SelectedForm.Controls.Item(0).Paste()
         End If
     End Sub

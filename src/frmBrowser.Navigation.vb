@@ -396,7 +396,7 @@ Partial Public Class frmBrowser
         End If
     End Function
 
-    Public Function ToolStipvisible(ByVal visible As Boolean)
+    Public Function ToolStripVisible(ByVal visible As Boolean)
         If visible = False Then
             StatusStrip1.Visible = False
         Else

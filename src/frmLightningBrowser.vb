@@ -625,7 +625,7 @@ Partial Public Class frmLightningBrowser
         Panel1.Visible = visible
     End Function
 
-    Public Function ToolStipvisible(ByVal visible As Boolean)
+    Public Function ToolStripVisible(ByVal visible As Boolean)
         StatusStrip1.Visible = visible
     End Function
 

@@ -17,8 +17,8 @@ Namespace My
 
             For Each url In e.CommandLine
                 Dim lightning As New frmLightningBrowser
-                For Each tabs In My.Settings.tabcount
-                    If Form1.TabControl1.TabPages.Count <> tabs Then
+                For Each entry In My.Settings.tabcount
+                    If Form1.TabControl1.TabPages.Count <> entry Then
                         Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 0, Form1.Addtab.Location.Y + 0)
 
 
