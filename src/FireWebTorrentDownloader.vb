@@ -11,20 +11,20 @@ Public Class FireWebTorrentDownloader
             Try
                 Dim torrent As Dictionary(Of String, Object) = ReadValue(System.IO.File.ReadAllBytes(open.FileName), 0)
                 Dim info As Dictionary(Of String, Object) = torrent("info")
-                Label2.Text = Str(info("name"))
-                Label4.Text = If(torrent.ContainsKey("announce"), Str(torrent("announce")), "")
+                Label2.Text = Utf8Text(info("name"))
+                Label4.Text = If(torrent.ContainsKey("announce"), Utf8Text(torrent("announce")), "")
                 ListBox1.Items.Clear()
                 If info.ContainsKey("files") Then
                     ' A torrent of several files lists each with its path parts and length.
                     For Each file As Dictionary(Of String, Object) In info("files")
                         Dim parts As New List(Of String)
                         For Each part In file("path")
-                            parts.Add(Str(part))
+                            parts.Add(Utf8Text(part))
                         Next
                         ListBox1.Items.Add(String.Join("/", parts) & " (" & file("length") & " bytes)")
                     Next
                 Else
-                    ListBox1.Items.Add(Str(info("name")) & " (" & info("length") & " bytes)")
+                    ListBox1.Items.Add(Utf8Text(info("name")) & " (" & info("length") & " bytes)")
                 End If
             Catch ex As Exception
                 MessageBox.Show("This torrent file could not be read: " & ex.Message, "FireWeb Torrent Downloader")
@@ -32,7 +32,7 @@ Public Class FireWebTorrentDownloader
         End If
     End Sub
 
-    Private Function Str(ByVal value As Byte()) As String
+    Private Function Utf8Text(ByVal value As Byte()) As String
         Return Encoding.UTF8.GetString(value)
     End Function
 
@@ -57,7 +57,7 @@ Public Class FireWebTorrentDownloader
                 Dim dict As New Dictionary(Of String, Object)
                 pos += 1
                 While data(pos) <> AscW("e"c)
-                    Dim key As String = Str(ReadValue(data, pos))
+                    Dim key As String = Utf8Text(ReadValue(data, pos))
                     dict(key) = ReadValue(data, pos)
                 End While
                 pos += 1

@@ -20,8 +20,8 @@ Public Class History
         Dim tab As Form
         If My.Settings.OpenLightningStartup = False Then tab = New frmBrowser() Else tab = New frmLightningBrowser()
         Form1.TabControl1.TabPages.Add(tab)
-        For Each cnt In My.Settings.tabcount
-            If Form1.TabControl1.TabPages.Count = cnt Then
+        For Each entry In My.Settings.tabcount
+            If Form1.TabControl1.TabPages.Count = entry Then
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)
             End If
         Next

@@ -18,8 +18,8 @@ Public Class RSSREADER
     End Sub
 
     Private Sub RSSREADER_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        For Each Tab As String In My.Settings.tabcountending
-            If Form1.TabControl1.TabPages.Count <> Tab Then
+        For Each entry As String In My.Settings.tabcountending
+            If Form1.TabControl1.TabPages.Count <> entry Then
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X - 0, Form1.Addtab.Location.Y - 0)
             Else
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X - 200, Form1.Addtab.Location.Y - 0)

@@ -11,8 +11,8 @@ Public Class RSS_Show
         Dim channel As Rss.RssChannel = rssfeed.Channels(0)
         Dim reader As New RSSREADER
         Form1.TabControl1.TabPages.Add(reader)
-        For Each StrItem As String In My.Settings.tabcount
-            If Form1.TabControl1.TabPages.Count = StrItem Then
+        For Each entry As String In My.Settings.tabcount
+            If Form1.TabControl1.TabPages.Count = entry Then
                 Form1.Addtab.Location = New System.Drawing.Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)
             End If
         Next

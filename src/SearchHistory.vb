@@ -17,8 +17,8 @@ Public Class SearchHistory
         End If
         Dim brw As New frmBrowser()
         Form1.TabControl1.TabPages.Add(brw)
-        For Each cnt In My.Settings.tabcount
-            If Form1.TabControl1.TabPages.Count = cnt Then
+        For Each entry In My.Settings.tabcount
+            If Form1.TabControl1.TabPages.Count = entry Then
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)
             End If
         Next

@@ -7,8 +7,8 @@ Imports System.Security.Cryptography
 Public Class frmBM
     Private Sub frmBM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' GetFiles throws if this folder does not exist, so the window cannot load without it.
-        Dim directiry As New DirectoryInfo(System.Windows.Forms.Application.StartupPath & "\User Data\Bookmarks\")
-        Dim files As FileInfo() = directiry.GetFiles()
+        Dim bookmarkFolder As New DirectoryInfo(System.Windows.Forms.Application.StartupPath & "\User Data\Bookmarks\")
+        Dim files As FileInfo() = bookmarkFolder.GetFiles()
         Dim file As FileInfo
         For Each file In files
             Dim lvt As ListViewItem
@@ -34,8 +34,8 @@ Public Class frmBM
             Dim brw As New frmBrowser()
             Form1.TabControl1.TabPages.Add(brw)
             ' Here the page is already added before the loop, so the count includes the new tab.
-            For Each cnt In My.Settings.tabcount
-                If Not Form1.TabControl1.TabPages.Count = cnt Then
+            For Each entry In My.Settings.tabcount
+                If Not Form1.TabControl1.TabPages.Count = entry Then
                     Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 0, Form1.Addtab.Location.Y + 0)
                 Else
                     Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)
@@ -47,8 +47,8 @@ Public Class frmBM
         Else
             Dim lw As New frmLightningBrowser()
             Form1.TabControl1.TabPages.Add(lw)
-            For Each cnt In My.Settings.tabcount
-                If Not Form1.TabControl1.TabPages.Count = cnt Then
+            For Each entry In My.Settings.tabcount
+                If Not Form1.TabControl1.TabPages.Count = entry Then
                     Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 0, Form1.Addtab.Location.Y + 0)
                 Else
                     Form1.Addtab.Location = New Point(Form1.Addtab.Location.X + 200, Form1.Addtab.Location.Y + 0)

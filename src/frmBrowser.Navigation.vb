@@ -237,16 +237,16 @@ Partial Public Class frmBrowser
         ' page, not just the visible part. A document with no body, or a zero height or width,
         ' has nothing to capture and keeps the last capture.
         If Me.FireWebBrowser.Document.Body IsNot Nothing AndAlso Me.FireWebBrowser.Document.Body.ScrollRectangle.Width > 0 AndAlso Me.FireWebBrowser.Document.Body.ScrollRectangle.Height > 0 Then
-            Dim Height As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Height()
-            Dim Width As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Width()
-            Me.FireWebBrowser.Size = New Size(Width, Height)
+            Dim pageHeight As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Height()
+            Dim pageWidth As Integer = Me.FireWebBrowser.Document.Body.ScrollRectangle.Width()
+            Me.FireWebBrowser.Size = New Size(pageWidth, pageHeight)
 
-            Dim b As New Bitmap(Width, Height)
-            Me.FireWebBrowser.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+            Dim pageImage As New Bitmap(pageWidth, pageHeight)
+            Me.FireWebBrowser.DrawToBitmap(pageImage, New Rectangle(0, 0, pageImage.Width, pageImage.Height))
 
             ' The capture it replaces is released.
             If ImagePage.Image IsNot Nothing Then ImagePage.Image.Dispose()
-            ImagePage.Image = b
+            ImagePage.Image = pageImage
         End If
 
         ' CBool accepts only text that converts to a Boolean, such as "True" or "False". Any other
@@ -342,8 +342,8 @@ Partial Public Class frmBrowser
         ' Each tabcountending entry is converted to a number for the comparison with Count. Only
         ' entries equal to the tab count move Addtab 200 pixels left, and the other branch leaves
         ' it where it is.
-        For Each s As String In My.Settings.tabcountending
-            If Form1.TabControl1.TabPages.Count <> s Then
+        For Each entry As String In My.Settings.tabcountending
+            If Form1.TabControl1.TabPages.Count <> entry Then
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X - 0, Form1.Addtab.Location.Y - 0)
             Else
                 Form1.Addtab.Location = New Point(Form1.Addtab.Location.X - 200, Form1.Addtab.Location.Y - 0)

@@ -313,10 +313,10 @@ Partial Public Class frmBrowser
     End Sub
 
     Private Sub CopyImageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyImageToolStripMenuItem.Click
-        Dim CopyImage As New PictureBox
-        LoadWebImageToPictureBox(CopyImage, Ele.GetAttribute("src"))
-        System.Windows.Forms.Clipboard.SetImage(CopyImage.Image)
-        CopyImage.Dispose()
+        Dim imageBox As New PictureBox
+        LoadWebImageToPictureBox(imageBox, Ele.GetAttribute("src"))
+        System.Windows.Forms.Clipboard.SetImage(imageBox.Image)
+        imageBox.Dispose()
     End Sub
 
     Private Sub CopyImageLocationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyImageLocationToolStripMenuItem.Click
@@ -324,40 +324,40 @@ Partial Public Class frmBrowser
     End Sub
 
     Private Sub SaveImageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveImageToolStripMenuItem.Click
-        Dim CopyImage As New PictureBox
+        Dim imageBox As New PictureBox
         Dim ImageFilepath As String
-        Dim SaveImage As New SaveFileDialog
+        Dim saveDialog As New SaveFileDialog
         Dim srcParts() As String
         Try
 
             ImageFilepath = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
-            SaveImage.InitialDirectory = ImageFilepath.ToString()
+            saveDialog.InitialDirectory = ImageFilepath
 
             ' The suggested file name is whatever follows the last "/" in src. For example,
             ' ".../img/logo.png?v=2" gives "logo.png?v=2", and a src ending in "/" gives an empty
             ' name.
             srcParts = Split(Ele.GetAttribute("src"), "/")
 
-            SaveImage.Title = "Save web image"
-            SaveImage.FileName = srcParts(UBound(srcParts)).ToString
+            saveDialog.Title = "Save web image"
+            saveDialog.FileName = srcParts(UBound(srcParts))
 
 
-            If SaveImage.ShowDialog = DialogResult.OK Then
-                If SaveImage.FileName = String.Empty Then
+            If saveDialog.ShowDialog = DialogResult.OK Then
+                If saveDialog.FileName = String.Empty Then
                     Exit Sub
                 End If
-                LoadWebImageToPictureBox(CopyImage, Ele.GetAttribute("src"))
+                LoadWebImageToPictureBox(imageBox, Ele.GetAttribute("src"))
                 ' The image is encoded as PNG or JPEG when the chosen name says so, else as GIF.
                 Dim format As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Gif
-                If SaveImage.FileName.ToLower.EndsWith(".png") Then format = System.Drawing.Imaging.ImageFormat.Png
-                If SaveImage.FileName.ToLower.EndsWith(".jpg") Or SaveImage.FileName.ToLower.EndsWith(".jpeg") Then format = System.Drawing.Imaging.ImageFormat.Jpeg
-                CopyImage.Image.Save(SaveImage.FileName, format)
+                If saveDialog.FileName.ToLower.EndsWith(".png") Then format = System.Drawing.Imaging.ImageFormat.Png
+                If saveDialog.FileName.ToLower.EndsWith(".jpg") Or saveDialog.FileName.ToLower.EndsWith(".jpeg") Then format = System.Drawing.Imaging.ImageFormat.Jpeg
+                imageBox.Image.Save(saveDialog.FileName, format)
             End If
         Catch ex As Exception
             MsgBox("Unable to Save Image")
         Finally
-            CopyImage.Dispose()
-            SaveImage.Dispose()
+            imageBox.Dispose()
+            saveDialog.Dispose()
         End Try
     End Sub
 

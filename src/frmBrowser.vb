@@ -1,5 +1,3 @@
-Imports ElreVex.Kleinma.Controls.VBCMWebBrowser
-Imports ElreVex.Kleinma.Controls
 Imports System.Xml
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmBrowser

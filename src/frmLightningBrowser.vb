@@ -61,8 +61,8 @@ Partial Public Class frmLightningBrowser
                 Dim reader As New RSSREADER
                 Form1.TabControl1.TabPages.Add(reader)
 
-                For Each StrItem As String In My.Settings.tabcount
-                    If Form1.TabControl1.TabPages.Count <> StrItem Then
+                For Each entry As String In My.Settings.tabcount
+                    If Form1.TabControl1.TabPages.Count <> entry Then
 
                         Form1.Addtab.Location = New System.Drawing.Point(Form1.Addtab.Location.X + 0, Form1.Addtab.Location.Y + 0)
 
@@ -95,8 +95,8 @@ Partial Public Class frmLightningBrowser
                 Dim reader As New RSSREADER
                 Form1.TabControl1.TabPages.Add(reader)
 
-                For Each StrItem As String In My.Settings.tabcount
-                    If Form1.TabControl1.TabPages.Count <> StrItem Then
+                For Each entry As String In My.Settings.tabcount
+                    If Form1.TabControl1.TabPages.Count <> entry Then
 
                         Form1.Addtab.Location = New System.Drawing.Point(Form1.Addtab.Location.X + 0, Form1.Addtab.Location.Y + 0)
 
@@ -154,8 +154,8 @@ Partial Public Class frmLightningBrowser
                 End If
             Next
 
-            For Each tracksi As String In My.Settings.TrackingSites
-                If e.Uri.ToString.Contains(tracksi) Then
+            For Each trackingSite As String In My.Settings.TrackingSites
+                If e.Uri.ToString.Contains(trackingSite) Then
                     e.Cancel = True
                     GeckoWebBrowser1.LoadHtml("<html><title>Tracking Site</title><body bgcolor=orange><h1>This is a Tracking Site.</h1></body></html>")
 
@@ -164,9 +164,9 @@ Partial Public Class frmLightningBrowser
             Next
 
 
-            For Each malwares As String In My.Settings.MalwareDomain
+            For Each malwareDomain As String In My.Settings.MalwareDomain
 
-                If e.Uri.ToString = malwares Then
+                If e.Uri.ToString = malwareDomain Then
                     e.Cancel = True
 
                     MessageBox.Show("This is a malware site", "FireWeb", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -437,20 +437,20 @@ Partial Public Class frmLightningBrowser
     End Sub
 
     Private Sub CaptureWholePageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CaptureWholePageToolStripMenuItem.Click
-        Dim form1 As New ImageEditor
-        form1.Show()
+        Dim editor As New ImageEditor
+        editor.Show()
 
         Dim image As Bitmap = GeckoWebBrowser1.GetBitmap(GeckoWebBrowser1.Document.Body.OffsetWidth, GeckoWebBrowser1.Document.Body.OffsetHeight)
-        form1.PictureBox1.Image = image
+        editor.PictureBox1.Image = image
 
     End Sub
 
     Private Sub CaptureVisibleRegionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CaptureVisibleRegionToolStripMenuItem.Click
-        Dim form1 As New ImageEditor
-        form1.Show()
+        Dim editor As New ImageEditor
+        editor.Show()
 
         Dim image As Bitmap = GeckoWebBrowser1.GetBitmap(GeckoWebBrowser1.Width, GeckoWebBrowser1.Height)
-        form1.PictureBox1.Image = image
+        editor.PictureBox1.Image = image
 
     End Sub
 
