@@ -1,6 +1,6 @@
 Imports System.Collections.Specialized
 
-''' <summary>J9: bookmarks are stored and listed by View > Bookmarks; J11: Clear Browsing History clears the ticked kinds.</summary>
+''' <summary>Bookmarks are stored and listed by View > Bookmarks; Clear Browsing History clears the ticked kinds.</summary>
 Public Class BookmarkTests
     Private Shared ReadOnly UserData As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "User Data")
 

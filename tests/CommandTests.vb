@@ -1,4 +1,4 @@
-''' <summary>J21: the Edit, View and File menus act on the selected tab.</summary>
+''' <summary>The Edit, View and File menus act on the selected tab.</summary>
 ''' <remarks>
 ''' On a normal tab, Cut/Copy/Paste/Select All/Find/Open send keys (SendKeys) and Zoom, Print, Print
 ''' Preview, Page Setup and Save call the Internet Explorer control (ActiveXInstance.ExecWB,

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J16: the downloader fetches a file to the chosen path with progress, Downloads lists it,
+''' <summary>The downloader fetches a file to the chosen path with progress, Downloads lists it,
 ''' and the Download Manager and a Lightning tab's Save Link offer the page's files for download.</summary>
 Public Class DownloadTests
 

@@ -1,4 +1,4 @@
-''' <summary>J22: the Help menu's windows open with their content, an unhandled exception opens the
+''' <summary>The Help menu's windows open with their content, an unhandled exception opens the
 ''' crash report showing it, and the add-ons store and homepage open in Lightning tabs.</summary>
 Public Class HelpTests
 

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J10: History, Search History and Restore Last Session list what was visited and open it again.</summary>
+''' <summary>History, Search History and Restore Last Session list what was visited and open it again.</summary>
 Public Class HistoryTests
     Private Shared ReadOnly HistoryFolder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "User Data", "History")
 

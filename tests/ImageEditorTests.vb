@@ -1,6 +1,6 @@
 Imports System.Drawing.Imaging
 
-''' <summary>J17: the image editor opens a picture or a Lightning tab's capture, rotates, saves in each format and copies.</summary>
+''' <summary>The image editor opens a picture or a Lightning tab's capture, rotates, saves in each format and copies.</summary>
 Public Class ImageEditorTests
 
     ''' <summary>Types the path into the next open or save dialog and presses its Open/Save button.</summary>

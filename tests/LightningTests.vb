@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
-''' <summary>J8: a Lightning tab's bars, link menu, buttons, notices and drops do what their handlers say.</summary>
+''' <summary>A Lightning tab's bars, link menu, buttons, notices and drops do what their handlers say.</summary>
 Public Class LightningTests
 
     ''' <summary>File > New Tab > Lightning Mode, then the address typed in its bar and Enter.</summary>

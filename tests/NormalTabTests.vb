@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Reflection
 Imports System.Text
 
-''' <summary>J3 J4 J5 J12 J13 J14 J24: what the user does in a normal tab (frmBrowser).</summary>
+''' <summary>What the user does in a normal tab (frmBrowser).</summary>
 Public Class NormalTabTests
     Private Shared ReadOnly History As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "User Data", "History")
 

@@ -1,6 +1,6 @@
 Imports System.Collections.Specialized
 
-''' <summary>J6: a listed address is not loaded; its warning page shows instead, in both tab kinds.</summary>
+''' <summary>A listed address is not loaded; its warning page shows instead, in both tab kinds.</summary>
 Public Class ProtectionTests
     ''' <summary>Each protection list with the title of the warning page its entries get.</summary>
     Private Shared ReadOnly Lists As String(,) = {{"Blocklist", "Blocked Site"}, {"HackingSites", "Hacking Site"}, {"DangerousSite", "Dangerous Site"}, {"DangerousDownload", "Dangerous Downloads"}, {"TrackingSites", "Tracking Site"}, {"MalwareDomain", "Malware Warning"}, {"MalwareURL", "Malware Warning"}}

@@ -1,4 +1,4 @@
-''' <summary>J15: feeds found on a page, a feed address in a Lightning tab and Tools > RSS Reader open an RSS Reader tab that shows the selected item.</summary>
+''' <summary>Feeds found on a page, a feed address in a Lightning tab and Tools > RSS Reader open an RSS Reader tab that shows the selected item.</summary>
 Public Class RssTests
 
     Private Shared Function Feed(root As String) As String

@@ -1,7 +1,7 @@
 Imports System.Configuration
 
-''' <summary>J18: FireWeb Secure saves its data behind a login that guards the protected windows.
-''' J19: Options, Blocklist and User Info edit and show the settings the browser reads.</summary>
+''' <summary>FireWeb Secure saves its data behind a login that guards the protected windows.
+''' Options, Blocklist and User Info edit and show the settings the browser reads.</summary>
 Public Class SecureTests
 
     Private Shared Function Keep() As Dictionary(Of String, Object)

@@ -1,6 +1,6 @@
 Imports System.Threading
 
-''' <summary>J1 and J2: the program started the way README starts it, in a process of its own.</summary>
+''' <summary>The program started the way README starts it, in a process of its own.</summary>
 Public Class StartTests
     Private Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
     Private Shared ReadOnly History As String = Path.Combine(Folder, "User Data", "History")

@@ -1,4 +1,4 @@
-''' <summary>J7: tabs open, close, duplicate and reopen; the window title follows the selected tab.</summary>
+''' <summary>Tabs open, close, duplicate and reopen; the window title follows the selected tab.</summary>
 ''' <remarks>
 ''' Closing the last tab (Form1's Timer1) and File > Exit end the program with End, which would end
 ''' the test run too; they are tried by hand (README start, close every tab / click Exit).

@@ -1,4 +1,4 @@
-''' <summary>J20: Faster Navigating, Faster Search and Full Screen flip, say so in a popup and change the window.</summary>
+''' <summary>Faster Navigating, Faster Search and Full Screen flip, say so in a popup and change the window.</summary>
 Public Class ToggleTests
 
     Private Shared Function Popup(text As String) As Boolean

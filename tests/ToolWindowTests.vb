@@ -2,7 +2,7 @@ Imports System.IO.Compression
 Imports System.Text
 Imports UglyToad.PdfPig.Writer
 
-''' <summary>J23: NoteBook, QuickFill, PDF Viewer, Audio Player, Torrent Downloader, Manage Add-ons and
+''' <summary>NoteBook, QuickFill, PDF Viewer, Audio Player, Torrent Downloader, Manage Add-ons and
 ''' Import/Export Data each do the work their names say.</summary>
 Public Class ToolWindowTests
 
