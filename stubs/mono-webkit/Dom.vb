@@ -9,7 +9,7 @@ Namespace Mono.WebKit
 
     ''' <summary>One word, link text or image placeholder on a line of the drawn page.</summary>
     Friend Class Box
-        Public R As Rectangle
+        Public Bounds As Rectangle
         Public Text As String
         ' The element the text belongs to, and the link it is part of, if any.
         Public Node As HtmlNode
@@ -55,12 +55,12 @@ Namespace Mono.WebKit
     Friend Class Node
         Implements IElement
 
-        Friend D As Doc
-        Friend N As HtmlNode
+        Friend Page As Doc
+        Friend Parsed As HtmlNode
 
-        Sub New(d As Doc, n As HtmlNode)
-            Me.D = d
-            Me.N = n
+        Sub New(page As Doc, parsed As HtmlNode)
+            Me.Page = page
+            Me.Parsed = parsed
         End Sub
 
         Public Event Click As NodeEventHandler Implements INode.Click
@@ -111,24 +111,24 @@ Namespace Mono.WebKit
 
         Public ReadOnly Property TagName As String Implements IElement.TagName
             Get
-                Return N.Name.ToUpperInvariant()
+                Return Parsed.Name.ToUpperInvariant()
             End Get
         End Property
 
         ''' <summary>As the hosted engine does, href and src are given resolved against the page's address.</summary>
         Public Function GetAttribute(name As String) As String Implements IElement.GetAttribute
-            Dim value = N.GetAttributeValue(name, "")
-            If N.Attributes.Contains(name) AndAlso {"href", "src"}.Contains(name.ToLowerInvariant()) Then Return Pages.Resolve(New Uri(D.Address), value)
+            Dim value = Parsed.GetAttributeValue(name, "")
+            If Parsed.Attributes.Contains(name) AndAlso {"href", "src"}.Contains(name.ToLowerInvariant()) Then Return Pages.Resolve(New Uri(Page.Address), value)
             Return HtmlEntity.DeEntitize(value)
         End Function
 
         Public Sub SetAttribute(name As String, value As String) Implements IElement.SetAttribute
-            N.SetAttributeValue(name, value)
-            D.Changed()
+            Parsed.SetAttributeValue(name, value)
+            Page.Changed()
         End Sub
 
         Public Function GetElementsByTagName(name As String) As IElementCollection Implements IElement.GetElementsByTagName
-            Return D.List(N.Descendants().Where(Function(c) c.NodeType = HtmlNodeType.Element AndAlso (name = "*" OrElse String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase))))
+            Return Page.List(Parsed.Descendants().Where(Function(c) c.NodeType = HtmlNodeType.Element AndAlso (name = "*" OrElse String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase))))
         End Function
 
         Public ReadOnly Property All As IElementCollection Implements IElement.All
@@ -139,54 +139,54 @@ Namespace Mono.WebKit
 
         Public Property InnerHTML As String Implements IElement.InnerHTML
             Get
-                Return N.InnerHtml
+                Return Parsed.InnerHtml
             End Get
             Set(value As String)
-                N.InnerHtml = value
-                D.Changed()
+                Parsed.InnerHtml = value
+                Page.Changed()
             End Set
         End Property
 
         Public Property InnerText As String Implements IElement.InnerText
             Get
-                Return HtmlEntity.DeEntitize(N.InnerText)
+                Return HtmlEntity.DeEntitize(Parsed.InnerText)
             End Get
             Set(value As String)
-                N.InnerHtml = HtmlAgilityPack.HtmlDocument.HtmlEncode(value)
-                D.Changed()
+                Parsed.InnerHtml = HtmlAgilityPack.HtmlDocument.HtmlEncode(value)
+                Page.Changed()
             End Set
         End Property
 
         ''' <summary>Setting the html element's OuterHTML is how WinForms sets DocumentText: a new page.</summary>
         Public Property OuterHTML As String Implements IElement.OuterHTML
             Get
-                Return N.OuterHtml
+                Return Parsed.OuterHtml
             End Get
             Set(value As String)
-                If N Is D.Root Then
-                    D.Browser.Render(value)
+                If Parsed Is Page.Root Then
+                    Page.Browser.Render(value)
                     Return
                 End If
                 Dim part As New HtmlAgilityPack.HtmlDocument()
                 part.LoadHtml(value)
                 For Each c In part.DocumentNode.ChildNodes.ToList()
-                    N.ParentNode.InsertBefore(c, N)
+                    Parsed.ParentNode.InsertBefore(c, Parsed)
                 Next
-                N.Remove()
-                D.Changed()
+                Parsed.Remove()
+                Page.Changed()
             End Set
         End Property
 
         ''' <summary>The size of the element's drawn text; the body's is the page's (see Doc.Extent).</summary>
         Public ReadOnly Property ScrollWidth As Integer Implements IElement.ScrollWidth
             Get
-                Return D.Extent(N).Width
+                Return Page.Extent(Parsed).Width
             End Get
         End Property
 
         Public ReadOnly Property ScrollHeight As Integer Implements IElement.ScrollHeight
             Get
-                Return D.Extent(N).Height
+                Return Page.Extent(Parsed).Height
             End Get
         End Property
 
@@ -280,7 +280,7 @@ Namespace Mono.WebKit
 
         Sub New(browser As Engine, address As String, text As String)
             MyBase.New(Nothing, Nothing)
-            D = Me
+            Page = Me
             Me.Browser = browser
             Me.Address = address
             Parse(text)
@@ -289,7 +289,7 @@ Namespace Mono.WebKit
         ''' <summary>Reads the HTML in; a page without a body gets one around its content.</summary>
         Private Sub Parse(text As String)
             Html = Pages.Parse(text)
-            N = Html.DocumentNode
+            Parsed = Html.DocumentNode
             ActiveNode = Nothing
             Changed()
         End Sub
@@ -337,7 +337,7 @@ Namespace Mono.WebKit
                 x = Margin
                 y = Margin
                 Walk(BodyNode, Nothing)
-                Width = If(Boxes.Count = 0, Margin, Boxes.Max(Function(b) b.R.Right)) + Margin
+                Width = If(Boxes.Count = 0, Margin, Boxes.Max(Function(b) b.Bounds.Right)) + Margin
                 Height = y + If(x > Margin, Browser.LineHeight, 0) + Margin
             End If
             Return Boxes
@@ -378,7 +378,7 @@ Namespace Mono.WebKit
         Private Sub Put(text As String, node As HtmlNode, link As HtmlNode)
             Dim w = Browser.Measure(text)
             If x > Margin AndAlso x + w > Math.Max(Browser.ViewW, 200) - Margin Then Break()
-            Boxes.Add(New Box With {.R = New Rectangle(x, y, w, Browser.LineHeight), .Text = text, .Node = node, .Link = link})
+            Boxes.Add(New Box With {.Bounds = New Rectangle(x, y, w, Browser.LineHeight), .Text = text, .Node = node, .Link = link})
             x += w
         End Sub
 
@@ -391,7 +391,7 @@ Namespace Mono.WebKit
 
         ''' <summary>The box at a point of the page (page coordinates), or Nothing.</summary>
         Friend Function Hit(px As Integer, py As Integer) As Box
-            Return Layout().FirstOrDefault(Function(b) b.R.Contains(px, py))
+            Return Layout().FirstOrDefault(Function(b) b.Bounds.Contains(px, py))
         End Function
 
         ''' <summary>
@@ -403,7 +403,7 @@ Namespace Mono.WebKit
             If n Is Root OrElse n Is BodyNode OrElse n Is Html.DocumentNode Then Return New Size(Math.Max(Width, Browser.ViewW), Math.Max(Height, Browser.ViewH))
             Dim r = Rectangle.Empty
             For Each b In Boxes.Where(Function(c) c.Node.AncestorsAndSelf().Contains(n))
-                r = If(r.IsEmpty, b.R, Rectangle.Union(r, b.R))
+                r = If(r.IsEmpty, b.Bounds, Rectangle.Union(r, b.Bounds))
             Next
             Return r.Size
         End Function

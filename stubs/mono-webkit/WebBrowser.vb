@@ -342,7 +342,7 @@ Namespace Mono.WebKit
         Private Sub HostPaint(sender As Object, e As PaintEventArgs)
             e.Graphics.Clear(Color.White)
             For Each b In doc.Layout()
-                Dim r = b.R
+                Dim r = b.Bounds
                 r.Offset(0, -ScrollY)
                 If Not r.IntersectsWith(e.ClipRectangle) Then Continue For
                 If b.Node.Name = "img" Then e.Graphics.DrawRectangle(Pens.Gray, r.X, r.Y, r.Width - 4, r.Height - 1)
