@@ -114,15 +114,13 @@ Partial Public Class frmBrowser
         Next
         ' Ele is refreshed only after the checks above have run, so it always describes the
         ' previous pointer position.
-        Dim MP As Point = New Point(e.MousePosition.X, e.MousePosition.Y)
-        Ele = CurrentDocument.GetElementFromPoint(MP)
+        Ele = CurrentDocument.GetElementFromPoint(e.MousePosition)
     End Sub
     Private Sub CurrentDocument_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.HtmlElementEventArgs) Handles CurrentDocument.MouseMove
         ' If the lookup fails, Ele keeps its last value instead of raising an error on every mouse
         ' move.
         On Error Resume Next
-        Dim MP As Point = New Point(e.MousePosition.X, e.MousePosition.Y)
-        Ele = CurrentDocument.GetElementFromPoint(MP)
+        Ele = CurrentDocument.GetElementFromPoint(e.MousePosition)
     End Sub
 
     Public Sub WriteShortcut(ByVal url As String, ByVal filename As String)
@@ -395,7 +393,7 @@ Partial Public Class frmBrowser
         Properties.Show()
         Properties.Label5.Text = FireWebBrowser.Url.ToString
         Properties.Label6.Text = FireWebBrowser.DocumentTitle
-        Properties.Label7.Text = "" & FireWebBrowser.EncryptionLevel.ToString
+        Properties.Label7.Text = FireWebBrowser.EncryptionLevel.ToString
         Properties.Label8.Text = FireWebBrowser.DocumentType
     End Sub
 
@@ -463,7 +461,6 @@ Partial Public Class frmBrowser
     Private Sub OpenInNewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenInNewWindowToolStripMenuItem.Click
         Dim link As HtmlElement = FireWebBrowser.Document.ActiveElement
         Dim LinkHref As String = link.GetAttribute("href")
-        Dim browser As New frmBrowser
         Dim WindowForm As New Form1()
         WindowForm.Show()
         If LinkHref.StartsWith("/") Then
